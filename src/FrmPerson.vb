@@ -109,8 +109,8 @@ Public Class FrmPerson
         ' Fill opens the closed connection and closes it again on its own, so no explicit Open is
         ' needed before it.
         dm.Fill(dst, "TBLperson")
-        DataGridView2.DataMember = "TBLperson"
         DataGridView2.DataSource = dst
+        DataGridView2.DataMember = "TBLperson"
         cn.Close()
     End Sub
 
@@ -378,8 +378,8 @@ Public Class FrmPerson
         Dim dm As New OleDbDataAdapter("SELECT   * from TBLperson ", cn)
         Dim dst As New DataSet
         dm.Fill(dst, "TBLperson")
-        DataGridView1.DataMember = "TBLperson"
         DataGridView1.DataSource = dst
+        DataGridView1.DataMember = "TBLperson"
 
 
     End Sub
@@ -404,8 +404,8 @@ Public Class FrmPerson
         Dim dm As New OleDbDataAdapter("SELECT   * from TBLperson ", cn)
         Dim dst As New DataSet
         dm.Fill(dst, "TBLperson")
-        DataGridView2.DataMember = "TBLperson"
         DataGridView2.DataSource = dst
+        DataGridView2.DataMember = "TBLperson"
         cn.Close()
     End Sub
 
@@ -414,8 +414,8 @@ Public Class FrmPerson
         Dim dm As New OleDbDataAdapter("SELECT   * from TBLperson ", cn)
         Dim dst As New DataSet
         dm.Fill(dst, "TBLperson")
-        DataGridView1.DataMember = "TBLperson"
         DataGridView1.DataSource = dst
+        DataGridView1.DataMember = "TBLperson"
         cn.Close()
     End Sub
 
@@ -428,8 +428,8 @@ Public Class FrmPerson
         Dim dm As New OleDbDataAdapter("SELECT   * from TBLperson ", cn)
         Dim dst As New DataSet
         dm.Fill(dst, "TBLperson")
-        DataGridView3.DataMember = "TBLperson"
         DataGridView3.DataSource = dst
+        DataGridView3.DataMember = "TBLperson"
         cn.Close()
     End Sub
 
@@ -487,8 +487,8 @@ Public Class FrmPerson
 
         Dim dst As New DataSet
         dm.Fill(dst, "TBLperson")
-        DataGridView2.DataMember = "TBLperson"
         DataGridView2.DataSource = dst
+        DataGridView2.DataMember = "TBLperson"
         cn.Close()
     End Sub
 
@@ -502,8 +502,8 @@ Public Class FrmPerson
 
         Dim dst As New DataSet
         dm.Fill(dst, "TBLperson")
-        DataGridView3.DataMember = "TBLperson"
         DataGridView3.DataSource = dst
+        DataGridView3.DataMember = "TBLperson"
         cn.Close()
     End Sub
 
@@ -520,8 +520,8 @@ Public Class FrmPerson
 
         Dim dst As New DataSet
         dm.Fill(dst, "TBLperson")
-        DataGridView3.DataMember = "TBLperson"
         DataGridView3.DataSource = dst
+        DataGridView3.DataMember = "TBLperson"
 
         cn.Close()
     End Sub

@@ -79,8 +79,8 @@ Public Class FrmProcessreciv
         Dim ds As DataSet
         ds = New DataSet
         da.Fill(ds, "TblProcess")
-        DataGridView1.DataMember = "TblProcess"
         DataGridView1.DataSource = ds
+        DataGridView1.DataMember = "TblProcess"
         TextBox6.Text = ""
     End Sub
 
@@ -148,8 +148,8 @@ Public Class FrmProcessreciv
         Dim ds As DataSet
         ds = New DataSet
         da.Fill(ds, "TblProcess")
-        DataGridView1.DataMember = "TblProcess"
         DataGridView1.DataSource = ds
+        DataGridView1.DataMember = "TblProcess"
         Cn.Close()
     End Sub
 

@@ -305,8 +305,8 @@ Public Class FrmFilm
         ' The table name given to Fill must match DataMember below, or the grid finds no list to
         ' show.
         da.Fill(ds, "TBLfilme")
-        DataGridView1.DataMember = "TBLfilme"
         DataGridView1.DataSource = ds
+        DataGridView1.DataMember = "TBLfilme"
         conn.Close()
     End Sub
 
@@ -315,8 +315,8 @@ Public Class FrmFilm
         Dim da As New OleDbDataAdapter("SELECT   * from TBLfilme ", conn)
         Dim ds As New DataSet()
         da.Fill(ds, "TBLfilme")
-        DataGridView2.DataMember = "TBLfilme"
         DataGridView2.DataSource = ds
+        DataGridView2.DataMember = "TBLfilme"
         conn.Close()
 
     End Sub
@@ -329,8 +329,8 @@ Public Class FrmFilm
         Dim da As New OleDbDataAdapter("SELECT   * from TBLfilme ", conn)
         Dim ds As New DataSet()
         da.Fill(ds, "TBLfilme")
-        DataGridView3.DataMember = "TBLfilme"
         DataGridView3.DataSource = ds
+        DataGridView3.DataMember = "TBLfilme"
         conn.Close()
     End Sub
 

@@ -285,8 +285,8 @@ Public Class FrmSeller
         ' DataMember must match the table name given to Fill. The grid columns bind by
         ' DataPropertyName to scode, sname and sfam, so those database column names must stay as
         ' they are.
-        DataGridView1.DataMember = "TBLseller"
         Me.DataGridView1.DataSource = ds
+        DataGridView1.DataMember = "TBLseller"
         c.Close()
     End Sub
 
@@ -302,8 +302,8 @@ Public Class FrmSeller
         d = New OleDbDataAdapter("SELECT   * from TBLseller ", c)
         ds = New DataSet()
         d.Fill(ds, "TBLseller")
-        DataGridView4.DataMember = "TBLseller"
         Me.DataGridView4.DataSource = ds
+        DataGridView4.DataMember = "TBLseller"
         c.Close()
     End Sub
 
@@ -319,8 +319,8 @@ Public Class FrmSeller
         d = New OleDbDataAdapter("SELECT   * from TBLseller ", c)
         ds = New DataSet()
         d.Fill(ds, "TBLseller")
-        DataGridView5.DataMember = "TBLseller"
         Me.DataGridView5.DataSource = ds
+        DataGridView5.DataMember = "TBLseller"
         c.Close()
     End Sub
 

@@ -248,8 +248,8 @@ Public Class FrmGrov
         ' The table name given to Fill must match the DataMember set on the grid, or the grid
         ' shows no rows.
         cm.Fill(ds, "TBLgrov")
-        DataGridView1.DataMember = "TBLgrov"
         DataGridView1.DataSource = ds
+        DataGridView1.DataMember = "TBLgrov"
         Connection.Close()
 
     End Sub
@@ -265,8 +265,8 @@ Public Class FrmGrov
         Dim ds As New DataSet
 
         cm.Fill(ds, "TBLgrov")
-        DataGridView2.DataMember = "TBLgrov"
         DataGridView2.DataSource = ds
+        DataGridView2.DataMember = "TBLgrov"
         Connection.Close()
 
     End Sub
@@ -282,8 +282,8 @@ Public Class FrmGrov
         Dim ds As New DataSet
 
         cm.Fill(ds, "TBLgrov")
-        DataGridView3.DataMember = "TBLgrov"
         DataGridView3.DataSource = ds
+        DataGridView3.DataMember = "TBLgrov"
         Connection.Close()
 
     End Sub

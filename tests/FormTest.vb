@@ -64,7 +64,7 @@ Public MustInherit Class FormTest
 
     ''' <summary>The rows that a grid shows, each as its cells joined by "|".</summary>
     Protected Shared Function Listed(ByVal grid As DataGridView) As List(Of String)
-        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.DataBoundItem IsNot Nothing).
             Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.Value))).ToList()
     End Function
 
