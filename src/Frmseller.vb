@@ -106,8 +106,7 @@ Public Class FrmSeller
 
     Private Sub TxtCoded_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtCoded.KeyDown
         If e.KeyCode = Keys.Enter Then
-            ' Enter here jumps straight to the family name box, skipping TxtNamed.
-            TxtFamd.Select()
+            TxtNamed.Select()
         End If
     End Sub
 
