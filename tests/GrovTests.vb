@@ -1,0 +1,74 @@
+Public Class GrovTests
+    Inherits FormTest
+
+    Private Const Prompt As String = "کد مشتری را وارد کنید "
+
+    Private Function OpenItems() As FrmGrov
+        Exec("INSERT INTO TblGrov VALUES (9, 'Passport')")
+        Return Open(Of FrmGrov)()
+    End Function
+
+    <Fact>
+    Sub AddingADepositItemStoresIt()
+        Dim form = OpenItems()
+        form.TxtCode.Text = "10"
+        PressEnter(form.TxtCode)
+        Assert.Same(form.TxtName, form.ActiveControl)
+        form.TxtName.Text = "Card"
+        Answer(AddressOf form.BtnOk.PerformClick)
+        Assert.Equal({"اطلاعات ثبت شد"}, Shown)
+        Assert.Equal({"9|Passport", "10|Card"}, Rows("SELECT * FROM TblGrov"))
+    End Sub
+
+    <Fact>
+    Sub ARepeatedOrNonNumericCodeIsRefused()
+        Dim form = OpenItems()
+        form.TxtCode.Text = "9"
+        Answer(Sub() PressEnter(form.TxtCode))
+        Answer(AddressOf form.BtnOk.PerformClick)
+        form.TxtCode.Text = "x"
+        Answer(AddressOf form.BtnOk.PerformClick)
+        Assert.Equal({"کد گرو تکراری می باشد", "مشخصات را کامل وارد کنید ", "مشخصات را کامل وارد کنید "}, Shown)
+        Assert.Equal({"9|Passport"}, Rows("SELECT * FROM TblGrov"))
+    End Sub
+
+    <Fact>
+    Sub ADepositItemFoundByCodeIsEdited()
+        Dim form = OpenItems()
+        form.TabControl1.SelectedTab = form.TabPage2
+        Answer(AddressOf form.BtnSerch.PerformClick, "9")
+        Assert.Equal("Passport", form.TxtNameE.Text)
+        form.TxtNameE.Text = "ID card"
+        Answer(AddressOf form.BtnOkE.PerformClick)
+        Assert.Equal({Prompt, "اطلاعات ویرایش  شد"}, Shown)
+        Assert.Equal({"9|ID card"}, Rows("SELECT * FROM TblGrov"))
+    End Sub
+
+    <Fact>
+    Sub AnUnknownCodeIsNotFoundAndAGridClickFillsTheBoxes()
+        Dim form = OpenItems()
+        form.TabControl1.SelectedTab = form.TabPage2
+        Answer(AddressOf form.BtnSerch.PerformClick, "1")
+        Assert.Equal({Prompt, "رکورد مورد نظر یافت نشد "}, Shown)
+        Assert.Equal("", form.TxtCodeE.Text)
+        ClickCell(form.DataGridView2, 0)
+        Assert.Equal("Passport", form.TxtNameE.Text)
+    End Sub
+
+    <Fact>
+    Sub ADepositItemIsDeletedAfterYesOnly()
+        Dim form = OpenItems()
+        form.TabControl1.SelectedTab = form.TabPage3
+        ClickCell(form.DataGridView3, 0)
+        Assert.Equal("Passport", form.TxtNameD.Text)
+        Answer(AddressOf form.BtnOkD.PerformClick, "No")
+        Assert.Single(Rows("SELECT * FROM TblGrov"))
+        form.TxtCodeD.Text = ""
+        Answer(AddressOf form.BtnSerchD.PerformClick, "9")
+        Assert.Equal("9", form.TxtCodeD.Text)
+        Answer(AddressOf form.BtnOkD.PerformClick, "Yes")
+        Assert.Empty(Rows("SELECT * FROM TblGrov"))
+        Assert.Equal("OK DELETE", Shown.Last())
+    End Sub
+
+End Class

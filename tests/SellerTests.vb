@@ -1,0 +1,76 @@
+Public Class SellerTests
+    Inherits FormTest
+
+    Private Const Seller As String = "5|Reza|Ahmadi"
+    Private Const Prompt As String = "کد مشتری را وارد کنید "
+
+    Private Function OpenSellers() As FrmSeller
+        Exec("INSERT INTO TBLseller VALUES (5, 'Reza', 'Ahmadi')")
+        Return Open(Of FrmSeller)()
+    End Function
+
+    <Fact>
+    Sub AddingASellerStoresIt()
+        Dim form = OpenSellers()
+        form.TxtCode.Text = "6"
+        PressEnter(form.TxtCode)
+        Assert.Same(form.TxtName, form.ActiveControl)
+        form.TxtName.Text = "Mina"
+        form.TxtFam.Text = "Sadeghi"
+        Answer(AddressOf form.BtnOk.PerformClick)
+        Assert.Equal({"اطلاعات ثبت شد"}, Shown)
+        Assert.Equal({Seller, "6|Mina|Sadeghi"}, Rows("SELECT * FROM TBLseller"))
+    End Sub
+
+    <Fact>
+    Sub ARepeatedOrNonNumericCodeIsRefused()
+        Dim form = OpenSellers()
+        form.TxtCode.Text = "5"
+        Answer(Sub() PressEnter(form.TxtCode))
+        Answer(AddressOf form.BtnOk.PerformClick)
+        form.TxtCode.Text = "x"
+        Answer(AddressOf form.BtnOk.PerformClick)
+        Assert.Equal({"کد فروشنده تکراری می باشد", "مشخصات را کامل وارد کنید ", "مشخصات را کامل وارد کنید "}, Shown)
+        Assert.Equal({Seller}, Rows("SELECT * FROM TBLseller"))
+    End Sub
+
+    <Fact>
+    Sub ASellerFoundByCodeIsEdited()
+        Dim form = OpenSellers()
+        form.TabControl1.SelectedTab = form.TabPage2
+        Answer(AddressOf form.BtnSerchv.PerformClick, "5")
+        Assert.Equal("Reza", form.TxtNamev.Text)
+        form.TxtFamv.Text = "Ahmadian"
+        Answer(AddressOf form.BtnOkv.PerformClick)
+        Assert.Equal({Prompt, "اطلاعات ویرایش  شد"}, Shown)
+        Assert.Equal({"5|Reza|Ahmadian"}, Rows("SELECT * FROM TBLseller"))
+    End Sub
+
+    <Fact>
+    Sub AnUnknownCodeIsNotFoundAndAGridClickFillsTheBoxes()
+        Dim form = OpenSellers()
+        form.TabControl1.SelectedTab = form.TabPage2
+        Answer(AddressOf form.BtnSerchv.PerformClick, "7")
+        Assert.Equal({Prompt, "رکورد مورد نظر یافت نشد "}, Shown)
+        Assert.Equal("", form.TxtCodev.Text)
+        ClickCell(form.DataGridView4, 0)
+        Assert.Equal("Ahmadi", form.TxtFamv.Text)
+    End Sub
+
+    <Fact>
+    Sub ASellerIsDeletedAfterYesOnly()
+        Dim form = OpenSellers()
+        form.TabControl1.SelectedTab = form.TabPage3
+        ClickCell(form.DataGridView5, 0)
+        Assert.Equal("Reza", form.TxtNamed.Text)
+        Answer(AddressOf form.BtnDel.PerformClick, "No")
+        Assert.Equal({Seller}, Rows("SELECT * FROM TBLseller"))
+        Answer(AddressOf form.BtnSerch.PerformClick, "5")
+        PressEnter(form.TxtCoded)
+        Assert.Same(form.TxtNamed, form.ActiveControl)
+        Answer(AddressOf form.BtnDel.PerformClick, "Yes")
+        Assert.Empty(Rows("SELECT * FROM TBLseller"))
+        Assert.Equal("OK DELETE", Shown.Last())
+    End Sub
+
+End Class
