@@ -11,6 +11,16 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Sub WithoutTheDatabaseASaveIsRefusedAndNoDatabaseIsMade()
+        Dim form = Open(Of FrmGrov)()
+        IO.File.Delete("cdcloob.mdb")
+        form.TxtCode.Text = "1"
+        Answer(AddressOf form.BtnOk.PerformClick)
+        Assert.Equal({"مشخصات را کامل وارد کنید "}, Shown)
+        Assert.False(IO.File.Exists("cdcloob.mdb"))
+    End Sub
+
+    <Fact>
     Sub TheReportSelectsByTheReceiptBox()
         Dim report = Open(Of FrmCd)()
         report.CheckBox1.Checked = True
