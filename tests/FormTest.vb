@@ -62,7 +62,11 @@ Public MustInherit Class FormTest
         Return f
     End Function
 
-    ''' <summary>The rows that a grid shows, each as its cells joined by "|".</summary>
+    ''' <summary>
+    ''' The rows of data that a grid shows, each as its cells joined by "|". The row for a new entry
+    ''' is left out, and so is the blank row that Mono's grid keeps from binding to the DataSet
+    ''' before its DataMember is set.
+    ''' </summary>
     Protected Shared Function Listed(ByVal grid As DataGridView) As List(Of String)
         Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.DataBoundItem IsNot Nothing).
             Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.Value))).ToList()
