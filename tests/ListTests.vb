@@ -11,11 +11,7 @@ Public Class ListTests
     <Fact>
     Sub TheCustomersAreListedOnEachTab()
         Dim form = OpenPeople()
-        Assert.Equal(People, Listed(form.DataGridView1))
-        form.TabControl1.SelectedTab = form.TabPage2
-        Assert.Equal(People, Listed(form.DataGridView2))
-        form.TabControl1.SelectedTab = form.TabPage3
-        Assert.Equal(People, Listed(form.DataGridView3))
+        AssertEachTabLists(form.TabControl1, People, form.DataGridView1, form.DataGridView2, form.DataGridView3)
         form.TabControl1.SelectedTab = form.TabPage1
         Assert.Equal(People, Listed(form.DataGridView1))
     End Sub
@@ -42,37 +38,33 @@ Public Class ListTests
         Assert.Equal({People(1)}, Listed(form.DataGridView3))
     End Sub
 
+    ''' <summary>Enters each tab in turn and checks that its grid lists the rows.</summary>
+    Private Shared Sub AssertEachTabLists(ByVal tabs As TabControl, ByVal expected As String(), ParamArray grids As DataGridView())
+        For i = 0 To grids.Length - 1
+            tabs.SelectedIndex = i
+            Assert.Equal(expected, Listed(grids(i)))
+        Next
+    End Sub
+
     <Fact>
     Sub TheFilmsAreListedOnEachTab()
         Exec("INSERT INTO TBLfilme VALUES (3, 'Leila', 'Mehrjui', 'Hatami', 4)")
         Dim form = Open(Of FrmFilm)()
-        Assert.Equal({"3|Leila|Mehrjui|Hatami|4"}, Listed(form.DataGridView1))
-        form.TabControl1.SelectedTab = form.TabPage2
-        Assert.Equal({"3|Leila|Mehrjui|Hatami|4"}, Listed(form.DataGridView2))
-        form.TabControl1.SelectedTab = form.TabPage3
-        Assert.Equal({"3|Leila|Mehrjui|Hatami|4"}, Listed(form.DataGridView3))
+        AssertEachTabLists(form.TabControl1, {"3|Leila|Mehrjui|Hatami|4"}, form.DataGridView1, form.DataGridView2, form.DataGridView3)
     End Sub
 
     <Fact>
     Sub TheSellersAreListedOnEachTab()
         Exec("INSERT INTO TBLseller VALUES (5, 'Reza', 'Ahmadi')")
         Dim form = Open(Of FrmSeller)()
-        Assert.Equal({"5|Reza|Ahmadi"}, Listed(form.DataGridView1))
-        form.TabControl1.SelectedTab = form.TabPage2
-        Assert.Equal({"5|Reza|Ahmadi"}, Listed(form.DataGridView4))
-        form.TabControl1.SelectedTab = form.TabPage3
-        Assert.Equal({"5|Reza|Ahmadi"}, Listed(form.DataGridView5))
+        AssertEachTabLists(form.TabControl1, {"5|Reza|Ahmadi"}, form.DataGridView1, form.DataGridView4, form.DataGridView5)
     End Sub
 
     <Fact>
     Sub TheDepositItemsAreListedOnEachTab()
         Exec("INSERT INTO TblGrov VALUES (9, 'Passport')")
         Dim form = Open(Of FrmGrov)()
-        Assert.Equal({"9|Passport"}, Listed(form.DataGridView1))
-        form.TabControl1.SelectedTab = form.TabPage2
-        Assert.Equal({"9|Passport"}, Listed(form.DataGridView2))
-        form.TabControl1.SelectedTab = form.TabPage3
-        Assert.Equal({"9|Passport"}, Listed(form.DataGridView3))
+        AssertEachTabLists(form.TabControl1, {"9|Passport"}, form.DataGridView1, form.DataGridView2, form.DataGridView3)
     End Sub
 
     <Fact>
