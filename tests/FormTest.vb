@@ -22,7 +22,7 @@ Public MustInherit Class FormTest
     Protected Sub New()
         Directory.CreateDirectory(folder)
         Environment.CurrentDirectory = folder
-        Exec(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "cdcloob.sql")))
+        Exec(File.ReadAllText(Path.Combine(Path.GetDirectoryName(Me.GetType().Assembly.Location), "cdcloob.sql")))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
