@@ -1,6 +1,9 @@
 Imports System.Data.OleDb
 Public Class FrmProcess
 
+    ' The picked film's stock before this rental's count, as loaded and after each save.
+    Private stock As String
+
     ''' <summary>
     ''' Setting DialogResult closes the form when it was opened with ShowDialog. The caller gets OK
     ''' here too, the same result it would get from any other close.
@@ -35,6 +38,7 @@ Public Class FrmProcess
                 CmbPerson.Items.Add(objDataReader("pcode"))
             Loop
         End If
+        objConnect.Close()
         Dim objConnect1 As New OleDbConnection
         Dim objcommand1 As OleDbCommand
         Dim objDataReader1 As OleDbDataReader
@@ -55,6 +59,7 @@ Public Class FrmProcess
                 CmbFilme.Items.Add(objDataReader1("fcode"))
             Loop
         End If
+        objConnect1.Close()
         Dim strConnection2 As String = "provider=microsoft.jet.oledb.4.0;" & _
                  "data source=cdcloob.mdb"
         Dim objConnect2 As New OleDbConnection
@@ -75,6 +80,7 @@ Public Class FrmProcess
 
             Loop
         End If
+        objConnect2.Close()
         Dim strConnection3 As String = "provider=microsoft.jet.oledb.4.0;" & _
             "data source=cdcloob.mdb"
         Dim objConnect3 As New OleDbConnection
@@ -94,6 +100,7 @@ Public Class FrmProcess
 
             Loop
         End If
+        objConnect3.Close()
 
 
     End Sub
@@ -122,11 +129,12 @@ Public Class FrmProcess
         If objDataReader.HasRows = True Then
             objDataReader.Read()
 
-            ' Assigning the column to a String throws if pname or pfam is null.
-            Dim name As String = objDataReader("pname")
-            Dim lastName As String = objDataReader("pfam")
+            ' A null pname or pfam counts as empty.
+            Dim name As String = objDataReader("pname") & ""
+            Dim lastName As String = objDataReader("pfam") & ""
             Me.Txtperson.Text = name & " " & lastName
         End If
+        objConnect.Close()
 
     End Sub
     ''' <summary>
@@ -197,6 +205,8 @@ Public Class FrmProcess
         Command.Connection = Connection
         Command.CommandText = Sql
         Command.ExecuteNonQuery()
+        Connection.Close()
+        stock = Me.Txtm.Text
         MsgBox("اطلاعات ثبت شد")
 
         ' The film code, name, stock and TxtCount are not cleared. Setting TxtCount.Text would
@@ -237,10 +247,11 @@ Public Class FrmProcess
         If objDataReader.HasRows = True Then
             objDataReader.Read()
 
-            Dim name As String = objDataReader("sname")
-            Dim lastName As String = objDataReader("sfam")
+            Dim name As String = objDataReader("sname") & ""
+            Dim lastName As String = objDataReader("sfam") & ""
             Me.TxtSeller.Text = name & " " & lastName
         End If
+        objConnect.Close()
 
 
     End Sub
@@ -263,9 +274,11 @@ Public Class FrmProcess
         objDataReader = objcommand.ExecuteReader
         If objDataReader.HasRows = True Then
             objDataReader.Read()
-            Me.TxtFilme.Text = objDataReader("fname")
-            Me.Txtm.Text = objDataReader("fcount")
+            Me.TxtFilme.Text = objDataReader("fname") & ""
+            Me.Txtm.Text = objDataReader("fcount") & ""
+            stock = Me.Txtm.Text
         End If
+        objConnect.Close()
 
     End Sub
 
@@ -287,14 +300,15 @@ Public Class FrmProcess
         objDataReader = objcommand.ExecuteReader
         If objDataReader.HasRows = True Then
             objDataReader.Read()
-            Me.TxtGrove.Text = objDataReader("gname")
+            Me.TxtGrove.Text = objDataReader("gname") & ""
         End If
+        objConnect.Close()
     End Sub
 
     ''' <summary>
     ''' This runs on every change to the text, not once per entry. Each time, it subtracts the whole
-    ''' current count from the shown stock and saves the result. For example, typing 1 then 2 into a
-    ''' stock of 20 gives 19, then 19 − 12 = 7.
+    ''' current count from the film's stock before this rental and saves the result. For example,
+    ''' typing 1 then 2 into a stock of 20 gives 19, then 20 − 12 = 8.
     ''' </summary>
     Private Sub TxtCount_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtCount.TextChanged
         Dim strConnection1 As String = "provider=microsoft.jet.oledb.4.0;" & _
@@ -307,9 +321,8 @@ Public Class FrmProcess
         objConnect.ConnectionString = strConnection1
         objConnect.Open()
         objcommand = New OleDbCommand
-        ' Both strings are converted to numbers by late binding. An empty or non-numeric count,
-        ' such as after deleting the last digit, throws here before anything is written.
-        Me.Txtm.Text = (((Me.Txtm.Text) - (Me.TxtCount.Text)))
+        ' Val counts an empty or non-numeric count, such as after deleting the last digit, as 0.
+        Me.Txtm.Text = Val(stock) - Val(Me.TxtCount.Text)
         ' The update is keyed by the selected film code. With no film selected, no row changes,
         ' but the shown stock is still reduced.
         strSQL = "update tblfilme set fcount=? where fcode= ?"
@@ -318,6 +331,7 @@ Public Class FrmProcess
         objcommand.Connection = objConnect
         objcommand.CommandText = strSQL
         objcommand.ExecuteNonQuery()
+        objConnect.Close()
         MsgBox("اطلاعات ویرایش  شد", MsgBoxStyle.SystemModal, "ویرایش")
 
         ' The string is compared numerically. Red text marks zero or negative stock, and nothing

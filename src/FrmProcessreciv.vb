@@ -28,22 +28,22 @@ Public Class FrmProcessreciv
 
         Else
             dar.Read()
-            Txtcode.Text = dar.Item("fcode")
-            TxtNamef.Text = dar.Item("fname")
-            TxtNamep.Text = dar.Item("pname")
-            TxtGrove.Text = dar.Item("GNAME")
-            TxtPay.Text = dar.Item("PAY")
+            Txtcode.Text = dar.Item("fcode") & ""
+            TxtNamef.Text = dar.Item("fname") & ""
+            TxtNamep.Text = dar.Item("pname") & ""
+            TxtGrove.Text = dar.Item("GNAME") & ""
+            TxtPay.Text = dar.Item("PAY") & ""
             txtid.Text = dar.Item("id")
             Dim sp As String
             ' daterasiv is split by position as yyyy/mm/dd: characters 1-4, 6-7 and 9-10. Button1
             ' rebuilds it with "/" in the same layout.
-            sp = dar.Item("daterasiv")
+            sp = dar.Item("daterasiv") & ""
             TextBox6.Text = Mid(sp, 1, 4)
             TextBox5.Text = Mid(sp, 6, 2)
             TextBox4.Text = Mid(sp, 9, 2)
-            ' rasid is read as a Boolean for the check box.
-            CheckBox1.Checked = dar.Item("rasid")
-            Txtcount.Text = dar.Item("fcount")
+            ' rasid is read as a Boolean for the check box; an empty one leaves it unchecked.
+            CheckBox1.Checked = True.Equals(dar.Item("rasid"))
+            Txtcount.Text = dar.Item("fcount") & ""
 
             Dim Cn1 As OleDbConnection = New OleDbConnection
             Dim strc1 As String = "provider=microsoft.jet.oledb.4.0;data source=cdcloob.mdb"
@@ -65,10 +65,12 @@ Public Class FrmProcessreciv
 
             Else
                 dar1.Read()
-                txtm.Text = dar1.Item("fcount")
+                txtm.Text = dar1.Item("fcount") & ""
 
             End If
+            Cn1.Close()
         End If
+        Cn.Close()
     End Sub
 
     Private Sub FrmProcessreciv_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -106,7 +108,10 @@ Public Class FrmProcessreciv
 
             Dim cmd As OleDbCommand = New OleDbCommand
             Dim varsqlstr As String
-            varsqlstr = "Update  TblProcess  SET fcode =" + Txtcode.Text + ",fname='" + TxtNamef.Text + "'," + " Pname='" + TxtNamep.Text + "',gname='" + TxtGrove.Text + "',pay='" + TxtPay.Text + "'," + " rasid=" & CheckBox1.Checked & ",daterasiv='" + s1 + "'  WHERE fcode=" + Txtcode.Text
+            varsqlstr = "Update  TblProcess  SET fcode =" + Txtcode.Text + ",fname='" + TxtNamef.Text + "'," + " Pname='" + TxtNamep.Text + "',gname='" + TxtGrove.Text + "',pay='" + TxtPay.Text + "'," + " rasid=" & CheckBox1.Checked & ",daterasiv='" + s1 + "'  WHERE id=" + txtid.Text
+            cmd.Connection = cn
+            cmd.CommandText = varsqlstr
+            cmd.ExecuteNonQuery()
             varsqlstr = "update tblfilme set fcount=? where fcode= ?"
             ' Parameter order must match the "?" order: fcount first, then fcode.
             cmd.Parameters.AddWithValue("?", txtm.Text)
@@ -116,6 +121,7 @@ Public Class FrmProcessreciv
             cmd.CommandText = varsqlstr
 
             cmd.ExecuteNonQuery()
+            cn.Close()
 
             MsgBox("اطلاعات ویرایش  شد", MsgBoxStyle.OkOnly + MsgBoxStyle.SystemModal, "ویرایش")
 
@@ -133,7 +139,9 @@ Public Class FrmProcessreciv
             DataGridView1.Refresh()
 
         Catch ex As Exception
-
+            ' The stock was raised above but not stored.
+            txtm.Text = Val(txtm.Text) - Val(Txtcount.Text)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.SystemModal, "ویرایش")
         End Try
     End Sub
 
@@ -175,12 +183,13 @@ Public Class FrmProcessreciv
         Dim varsqlstr As String
         varsqlstr = "DELETE  FROM  TblProcess WHERE  id=?"
         ' txtid holds the id from the last lookup, or whatever was typed into it.
-        cmd.Parameters.AddWithValue("?", txtid.Text)
+        cmd.Parameters.AddWithValue("?", Val(txtid.Text))
 
         cmd.Connection = cn
         cmd.CommandText = varsqlstr
 
         cmd.ExecuteNonQuery()
+        cn.Close()
         MsgBox("OK DELETE")
     End Sub
 

@@ -28,7 +28,7 @@ Public Class ProcessTests
     End Sub
 
     <Fact>
-    Sub TheCountLowersTheStockAndWarnsWhenNoneIsLeft()
+    Sub TheCountLowersTheStockOnceAndWarnsWhenNoneIsLeft()
         AddAll()
         Dim form = Open(Of FrmProcess)()
         form.CmbFilme.SelectedIndex = 0
@@ -37,9 +37,11 @@ Public Class ProcessTests
         Assert.Equal("1", Stock())
         Assert.NotEqual(Color.Red, form.Txtm.ForeColor)
         Answer(Sub() form.TxtCount.AppendText("2"))
-        Assert.Equal("-11", Stock())
+        Assert.Equal("-10", Stock())
         Assert.Equal(Color.Red, form.Txtm.ForeColor)
-        Assert.Equal({Edited, Edited, "فیلم با این کد موجودی ندارد"}, Shown)
+        Answer(Sub() form.TxtCount.Text = "")
+        Assert.Equal("2", Stock())
+        Assert.Equal({Edited, Edited, "فیلم با این کد موجودی ندارد", Edited}, Shown)
     End Sub
 
     <Fact>
@@ -61,6 +63,8 @@ Public Class ProcessTests
         Answer(AddressOf form.BtnOk.PerformClick)
         Assert.Equal("اطلاعات ثبت شد", Shown.Last())
         Assert.Equal({"1|3|Leila|1|Ali Rezai|5|Reza Ahmadi|1|50|9|Passport|True|1403/2/1|1403/02/10"}, Rows("SELECT * FROM TblProcess"))
+        Answer(Sub() form.TxtCount.Text = "")
+        Assert.Equal("1", Stock())
     End Sub
 
     Private Function OpenReturns() As FrmProcessreciv
@@ -79,18 +83,27 @@ Public Class ProcessTests
                      {form.txtid.Text, form.Txtcode.Text, form.TxtNamef.Text, form.TxtNamep.Text, form.TxtGrove.Text, form.TxtPay.Text, form.Txtcount.Text, form.txtm.Text})
         Assert.Equal({"1403", "02", "10"}, {form.TextBox6.Text, form.TextBox5.Text, form.TextBox4.Text})
         Assert.True(form.CheckBox1.Checked)
+        Exec("INSERT INTO TblProcess (fcode) VALUES (3)")
         Answer(AddressOf form.Button2.PerformClick, "2")
+        Assert.Equal({"2", "", "", "2"}, {form.txtid.Text, form.TxtNamef.Text, form.TextBox6.Text, form.txtm.Text})
+        Assert.False(form.CheckBox1.Checked)
+        Answer(AddressOf form.Button2.PerformClick, "3")
         Assert.Equal("رکورد مورد نظر یافت نشد ", Shown.Last())
         Assert.Equal("", form.TxtNamef.Text)
     End Sub
 
     <Fact>
-    Sub ReturningAFilmRaisesItsStock()
+    Sub ReturningAFilmRaisesItsStockAndStoresTheRental()
         Dim form = OpenReturns()
+        Answer(AddressOf form.Button1.PerformClick)
+        Assert.NotEqual(Edited, Shown.Last())
+        Exec("INSERT INTO TblProcess (fcode, pname, pay) VALUES (3, 'Sara Karimi', '60')")
         Answer(AddressOf form.Button2.PerformClick, "1")
+        form.TxtPay.Text = "70"
         Answer(AddressOf form.Button1.PerformClick)
         Assert.Equal(Edited, Shown.Last())
         Assert.Equal("3", Stock())
+        Assert.Equal({"1|Ali Rezai|70|1403/02/10", "2|Sara Karimi|60|"}, Rows("SELECT id, pname, pay, daterasiv FROM TblProcess"))
     End Sub
 
     <Fact>
