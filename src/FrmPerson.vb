@@ -1,6 +1,9 @@
 Imports System.Data.OleDb
 
 Public Class FrmPerson
+    ' The code of the customer last loaded on the edit tab, which the edit keys on.
+    Private oldcode As String
+
     ''' <summary>
     ''' Setting DialogResult closes the form when it was shown with ShowDialog, and the caller gets
     ''' OK even though this tab saves nothing. The other two cancel buttons behave the same way.
@@ -47,6 +50,7 @@ Public Class FrmPerson
             Else
                 MsgBox("کد مشتری تکراری می باشد", MsgBoxStyle.SystemModal, "کد مشتری")
             End If
+            cn.Close()
         End If
     End Sub
 
@@ -188,6 +192,7 @@ Public Class FrmPerson
             ' The boxes are cleared only after the insert succeeds. On failure they keep their
             ' input for correction.
             cm.ExecuteNonQuery()
+            cn.Close()
             MsgBox("اطلاعات ثبت شد")
             TxtCode.Text = ""
             TxtName.Text = ""
@@ -196,8 +201,8 @@ Public Class FrmPerson
             TxtAdress.Text = ""
         Catch ex As Exception
             ' Every failure reaches this handler, whatever its cause, and shows the same "fill in
-            ' all details" message.
-            MsgBox("مشخصات مشتری را کامل وارد کنید ", MsgBoxStyle.SystemModal, "مشخصات مشتری")
+            ' all details" message, followed by the cause.
+            MsgBox("مشخصات مشتری را کامل وارد کنید " & vbCrLf & ex.Message, MsgBoxStyle.SystemModal, "مشخصات مشتری")
 
         End Try
     End Sub
@@ -240,15 +245,17 @@ Public Class FrmPerson
             TxtAdressv.Text = ""
 
         Else
-            ' Only the first matching row is read. Each column is converted to text, so a null
-            ' column fails here with no handler around it.
+            ' Only the first matching row is read. Each column is converted to text, a null one
+            ' to an empty box.
             Rs.Read()
             TxtCodev.Text = Rs("pcode")
-            TxtNamev.Text = Rs("pname")
-            TxtFamv.Text = Rs("pfam")
-            TxtTelv.Text = Rs("ptel")
-            TxtAdressv.Text = Rs("paddress")
+            TxtNamev.Text = Rs("pname") & ""
+            TxtFamv.Text = Rs("pfam") & ""
+            TxtTelv.Text = Rs("ptel") & ""
+            TxtAdressv.Text = Rs("paddress") & ""
         End If
+        oldcode = TxtCodev.Text
+        Cn.Close()
 
     End Sub
 
@@ -261,9 +268,9 @@ Public Class FrmPerson
 
             cn.Open()
             Dim str As String
-            ' The SET list and the WHERE clause both take their code from TxtCodev. The row that
-            ' gets updated is therefore the one whose code is in the box when the button is
-            ' pressed.
+            ' The SET list takes its code from TxtCodev and the WHERE clause the code of the
+            ' customer last loaded, so a changed code is stored on that row. With none loaded, it
+            ' is the row whose code is in the box.
             str = "Update  Tblperson  SET Pcode =@pcode" & _
             ",Pname=@pname, Pfam=@pfam,ptel=@ptel" & _
             ",paddress=@paddress" & _
@@ -277,8 +284,10 @@ Public Class FrmPerson
             cm.Parameters.AddWithValue("@paddress", TxtAdressv.Text)
             ' This must stay the last parameter added, because @oldcode is the last placeholder in
             ' the statement.
-            cm.Parameters.AddWithValue("@oldcode", TxtCodev.Text)
+            cm.Parameters.AddWithValue("@oldcode", If(oldcode = "", TxtCodev.Text, oldcode))
             cm.ExecuteNonQuery()
+            cn.Close()
+            oldcode = ""
 
             MsgBox("اطلاعات ویرایش  شد", MsgBoxStyle.SystemModal, "ویرایش")
             TxtCodev.Text = ""
@@ -287,7 +296,7 @@ Public Class FrmPerson
             TxtTelv.Text = ""
             TxtAdressv.Text = ""
         Catch ex As Exception
-            MsgBox("مشخصات مشتری را کامل وارد کنید ", MsgBoxStyle.SystemModal, "مشخصات مشتری")
+            MsgBox("مشخصات مشتری را کامل وارد کنید " & vbCrLf & ex.Message, MsgBoxStyle.SystemModal, "مشخصات مشتری")
         End Try
 
     End Sub
@@ -324,11 +333,12 @@ Public Class FrmPerson
         Else
             Rs.Read()
             TxtCoded.Text = Rs("pcode")
-            TxtNamed.Text = Rs("pname")
-            TxtFamd.Text = Rs("pfam")
-            TxtTeld.Text = Rs("ptel")
-            TxtAdressd.Text = Rs("paddress")
+            TxtNamed.Text = Rs("pname") & ""
+            TxtFamd.Text = Rs("pfam") & ""
+            TxtTeld.Text = Rs("ptel") & ""
+            TxtAdressd.Text = Rs("paddress") & ""
         End If
+        Cn.Close()
 
     End Sub
 
@@ -355,6 +365,7 @@ Public Class FrmPerson
             ' The affected-row count is ignored, so the confirmation appears even when no row
             ' matched.
             cm.ExecuteNonQuery()
+            cn.Close()
             MsgBox("OK DELETE")
             TxtCoded.Text = ""
             TxtNamed.Text = ""
@@ -440,8 +451,9 @@ Public Class FrmPerson
 
         Dim pcode As String
         ' Column index 0 is the pcode column. Item uses the column's collection index, so the user
-        ' reordering columns on screen does not change it. Clicking the blank new-row line yields
-        ' a null value here.
+        ' reordering columns on screen does not change it. A click on the header or on the blank
+        ' new-row line loads nothing.
+        If e.RowIndex < 0 OrElse DataGridView2.Rows(e.RowIndex).IsNewRow Then Exit Sub
         pcode = DataGridView2.Item(0, e.RowIndex).Value
         Dim Cn As New OleDbConnection
 
@@ -470,11 +482,13 @@ Public Class FrmPerson
         Else
             Rs.Read()
             TxtCodev.Text = Rs("pcode")
-            TxtNamev.Text = Rs("pname")
-            TxtFamv.Text = Rs("pfam")
-            TxtTelv.Text = Rs("ptel")
-            TxtAdressv.Text = Rs("paddress")
+            TxtNamev.Text = Rs("pname") & ""
+            TxtFamv.Text = Rs("pfam") & ""
+            TxtTelv.Text = Rs("ptel") & ""
+            TxtAdressv.Text = Rs("paddress") & ""
         End If
+        oldcode = TxtCodev.Text
+        Cn.Close()
 
     End Sub
 
@@ -563,11 +577,12 @@ Public Class FrmPerson
             Else
                 Rs.Read()
                 TxtCoded.Text = Rs("pcode")
-                TxtNamed.Text = Rs("pname")
-                TxtFamd.Text = Rs("pfam")
-                TxtTeld.Text = Rs("ptel")
-                TxtAdressd.Text = Rs("paddress")
+                TxtNamed.Text = Rs("pname") & ""
+                TxtFamd.Text = Rs("pfam") & ""
+                TxtTeld.Text = Rs("ptel") & ""
+                TxtAdressd.Text = Rs("paddress") & ""
             End If
+            Cn.Close()
         Catch ex As Exception
 
         End Try

@@ -6,6 +6,9 @@ Imports System.Math
 ''' </summary>
 Public Class FrmFilm
 
+    ' The code of the film last loaded on the edit tab, which the edit keys on.
+    Private oldfcode As String
+
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
@@ -31,6 +34,7 @@ Public Class FrmFilm
         cmd.CommandText = sqh
         cmd.Parameters.AddWithValue("fcode", TxtCodeD.Text)
         cmd.ExecuteNonQuery()
+        cn.Close()
         ' ExecuteNonQuery's row count is not checked, so this message shows even when no row had
         ' that code.
         MsgBox("OK DELETE")
@@ -39,6 +43,8 @@ Public Class FrmFilm
         TxtDirD.Text = ""
         TxtActorD.Text = ""
         TxtCountD.Text = ""
+        ' Refresh only repaints, so the tab's Enter handler reloads the rows first.
+        TabPage3_Enter(sender, e)
         DataGridView3.Refresh()
 
     End Sub
@@ -78,6 +84,7 @@ Public Class FrmFilm
             cmd.Parameters.AddWithValue("factor", TxtActor.Text)
             cmd.Parameters.AddWithValue("fcount", TxtCount.Text)
             cmd.ExecuteNonQuery()
+            cn.Close()
             MsgBox("اطلاعات ثبت شد")
             TxtCode.Text = ""
             TxtName.Text = ""
@@ -89,8 +96,8 @@ Public Class FrmFilm
             DataGridView1.Refresh()
         Catch ex As Exception
             ' Every failure ends here, not only missing fields: a failed open, a rejected value or
-            ' a refused insert all show the same message.
-            MsgBox("مشخصات فیلم را کامل وارد کنید ", MsgBoxStyle.SystemModal, "مشخصات فیلم")
+            ' a refused insert all show the same message, followed by the cause.
+            MsgBox("مشخصات فیلم را کامل وارد کنید " & vbCrLf & ex.Message, MsgBoxStyle.SystemModal, "مشخصات فیلم")
         End Try
     End Sub
 
@@ -109,6 +116,7 @@ Public Class FrmFilm
             cmd.CommandText = sqh
             cmd.Parameters.AddWithValue("fcode", TxtCode.Text)
             dr = cmd.ExecuteReader
+            cn.Close()
             ' No row means the code is free, so focus moves to the name box. On a match the
             ' message shows and focus stays on the code box for a new code.
             If dr.HasRows = False Then
@@ -160,8 +168,9 @@ Public Class FrmFilm
             cn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=cdcloob.mdb"
             cn.Open()
             cmd = New OleDb.OleDbCommand
-            ' Both the new fcode and the WHERE key are read from TxtCodeE, so the row changed is
-            ' the one whose code equals the box text when this runs.
+            ' The new fcode is read from TxtCodeE and the WHERE key is the code of the film last
+            ' loaded, so a changed code is stored on that row. With none loaded, the row changed
+            ' is the one whose code equals the box text when this runs.
             sqh = "update tblfilme set fcode=?,fname=?,fdir=?,factor=?,fcount=? WHERE fcode=?"
             cmd.Connection = cn
             cmd.CommandText = sqh
@@ -172,8 +181,10 @@ Public Class FrmFilm
             cmd.Parameters.AddWithValue("fdir", TxtDirE.Text)
             cmd.Parameters.AddWithValue("factor", TxtActorE.Text)
             cmd.Parameters.AddWithValue("fcount", TxtCountE.Text)
-            cmd.Parameters.AddWithValue("oldfcode", TxtCodeE.Text)
+            cmd.Parameters.AddWithValue("oldfcode", If(oldfcode = "", TxtCodeE.Text, oldfcode))
             cmd.ExecuteNonQuery()
+            cn.Close()
+            oldfcode = ""
             MsgBox("اطلاعات ویرایش  شد", MsgBoxStyle.SystemModal, "ویرایش")
             TxtCodeE.Text = ""
             TxtNameE.Text = ""
@@ -182,7 +193,7 @@ Public Class FrmFilm
             TxtCountE.Text = ""
             DataGridView2.Refresh()
         Catch ex As Exception
-            MsgBox("مشخصات فیلم را کامل وارد کنید ", MsgBoxStyle.SystemModal, "مشخصات فیلم")
+            MsgBox("مشخصات فیلم را کامل وارد کنید " & vbCrLf & ex.Message, MsgBoxStyle.SystemModal, "مشخصات فیلم")
         End Try
     End Sub
 
@@ -219,11 +230,13 @@ Public Class FrmFilm
             ' Fields are read by column name, so the table must keep these names. Each value is
             ' converted to text for display.
             TxtCodeE.Text = dr.Item("fcode")
-            TxtNameE.Text = dr.Item("fname")
-            TxtDirE.Text = dr.Item("fdir")
-            TxtActorE.Text = dr.Item("factor")
-            TxtCountE.Text = dr.Item("fcount")
+            TxtNameE.Text = dr.Item("fname") & ""
+            TxtDirE.Text = dr.Item("fdir") & ""
+            TxtActorE.Text = dr.Item("factor") & ""
+            TxtCountE.Text = dr.Item("fcount") & ""
         End If
+        oldfcode = TxtCodeE.Text
+        cn.Close()
         TxtCodeE.Select()
     End Sub
 
@@ -257,11 +270,12 @@ Public Class FrmFilm
         Else
             dr.Read()
             TxtCodeD.Text = dr.Item("fcode")
-            TxtNameD.Text = dr.Item("fname")
-            TxtDirD.Text = dr.Item("fdir")
-            TxtActorD.Text = dr.Item("factor")
-            TxtCountD.Text = dr.Item("fcount")
+            TxtNameD.Text = dr.Item("fname") & ""
+            TxtDirD.Text = dr.Item("fdir") & ""
+            TxtActorD.Text = dr.Item("factor") & ""
+            TxtCountD.Text = dr.Item("fcount") & ""
         End If
+        cn.Close()
     End Sub
 
     Private Sub TxtCodeE_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtCodeE.KeyDown
@@ -336,7 +350,9 @@ Public Class FrmFilm
 
     Private Sub DataGridView2_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellContentClick
         ' Column 0 is bound to fcode, so this takes the code of the clicked row and reloads that
-        ' record into the edit boxes.
+        ' record into the edit boxes. A click on the header or on the blank new-row line loads
+        ' nothing.
+        If e.RowIndex < 0 OrElse DataGridView2.Rows(e.RowIndex).IsNewRow Then Exit Sub
         Dim q As String = DataGridView2.Item(0, e.RowIndex).Value
         Dim cn As OleDb.OleDbConnection
         Dim cmd As OleDb.OleDbCommand
@@ -361,16 +377,20 @@ Public Class FrmFilm
         Else
             dr.Read()
             TxtCodeE.Text = dr.Item("fcode")
-            TxtNameE.Text = dr.Item("fname")
-            TxtDirE.Text = dr.Item("fdir")
-            TxtActorE.Text = dr.Item("factor")
-            TxtCountE.Text = dr.Item("fcount")
+            TxtNameE.Text = dr.Item("fname") & ""
+            TxtDirE.Text = dr.Item("fdir") & ""
+            TxtActorE.Text = dr.Item("factor") & ""
+            TxtCountE.Text = dr.Item("fcount") & ""
         End If
+        oldfcode = TxtCodeE.Text
+        cn.Close()
     End Sub
 
     Private Sub DataGridView3_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellContentClick
         ' Column 0 is bound to fcode, so this takes the code of the clicked row and reloads that
-        ' record into the delete boxes.
+        ' record into the delete boxes. A click on the header or on the blank new-row line loads
+        ' nothing.
+        If e.RowIndex < 0 OrElse DataGridView3.Rows(e.RowIndex).IsNewRow Then Exit Sub
         Dim q As String = DataGridView3.Item(0, e.RowIndex).Value
         Dim cn As OleDb.OleDbConnection
         Dim cmd As OleDb.OleDbCommand
@@ -395,11 +415,12 @@ Public Class FrmFilm
         Else
             dr.Read()
             TxtCodeD.Text = dr.Item("fcode")
-            TxtNameD.Text = dr.Item("fname")
-            TxtDirD.Text = dr.Item("fdir")
-            TxtActorD.Text = dr.Item("factor")
-            TxtCountD.Text = dr.Item("fcount")
+            TxtNameD.Text = dr.Item("fname") & ""
+            TxtDirD.Text = dr.Item("fdir") & ""
+            TxtActorD.Text = dr.Item("factor") & ""
+            TxtCountD.Text = dr.Item("fcount") & ""
         End If
+        cn.Close()
     End Sub
 
     Private Sub TxtNameE_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtNameE.TextChanged

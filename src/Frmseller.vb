@@ -2,6 +2,8 @@ Imports System.Data.OleDb
 
 Public Class FrmSeller
 
+    ' The code of the seller last loaded on the edit tab, which the edit keys on.
+    Private oldscode As String
 
 
     Private Sub BtnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancel.Click
@@ -45,6 +47,7 @@ Public Class FrmSeller
                 MsgBox("کد فروشنده تکراری می باشد", MsgBoxStyle.SystemModal, "کد فروشنده")
 
             End If
+            cnn.Close()
 
         End If
     End Sub
@@ -137,6 +140,7 @@ Public Class FrmSeller
             cmd.Parameters.AddWithValue("@sname", TxtName.Text)
             cmd.Parameters.AddWithValue("@sfam", TxtFam.Text)
             cmd.ExecuteNonQuery()
+            cnn.Close()
             MsgBox("اطلاعات ثبت شد")
 
             TxtCode.Text = ""
@@ -145,9 +149,9 @@ Public Class FrmSeller
 
         Catch ex As Exception
             ' Every exception lands here, including a failed open or a rejected insert, and all of
-            ' them show the same incomplete-input message. The boxes are cleared only after a
-            ' successful insert.
-            MsgBox("مشخصات را کامل وارد کنید ", MsgBoxStyle.SystemModal, "مشخصات فروشنده")
+            ' them show the same incomplete-input message, followed by the cause. The boxes are
+            ' cleared only after a successful insert.
+            MsgBox("مشخصات را کامل وارد کنید " & vbCrLf & ex.Message, MsgBoxStyle.SystemModal, "مشخصات فروشنده")
         End Try
 
     End Sub
@@ -175,11 +179,12 @@ Public Class FrmSeller
             TxtFamd.Text = ""
         Else
             dr.Read()
-            ' A null field cannot convert to String and throws at this assignment.
+            ' A null field shows as an empty box.
             TxtCoded.Text = dr("scode")
-            TxtNamed.Text = dr("sname")
-            TxtFamd.Text = dr("sfam")
+            TxtNamed.Text = dr("sname") & ""
+            TxtFamd.Text = dr("sfam") & ""
         End If
+        cnn.Close()
     End Sub
 
     Private Sub BtnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDel.Click
@@ -201,6 +206,7 @@ Public Class FrmSeller
         ' from a search.
         cmd.Parameters.AddWithValue("@scode", TxtCoded.Text)
         cmd.ExecuteNonQuery()
+        cnn.Close()
         MsgBox("OK DELETE")
         TxtCoded.Text = ""
         TxtNamed.Text = ""
@@ -231,9 +237,11 @@ Public Class FrmSeller
         Else
             dr.Read()
             TxtCodev.Text = dr("scode")
-            TxtNamev.Text = dr("sname")
-            TxtFamv.Text = dr("sfam")
+            TxtNamev.Text = dr("sname") & ""
+            TxtFamv.Text = dr("sfam") & ""
         End If
+        oldscode = TxtCodev.Text
+        cnn.Close()
 
     End Sub
 
@@ -246,22 +254,25 @@ Public Class FrmSeller
             Dim sql As String
             ' OleDb ignores parameter names and binds each ? marker by position. The four
             ' parameters must be added in marker order: new code, name, family name, then the
-            ' WHERE code. Both code values come from TxtCodev, so the row updated is the one whose
-            ' code is in that box.
+            ' WHERE code. The new code comes from TxtCodev and the WHERE code is that of the seller
+            ' last loaded, so a changed code is stored on that row. With none loaded, the row
+            ' updated is the one whose code is in the box.
             sql = "Update  Tblseller  SET Scode =?,Sname=?, Sfam=?  WHERE Scode=?"
             cmd.Connection = cnn
             cmd.CommandText = sql
             cmd.Parameters.AddWithValue("@newscode", TxtCodev.Text)
             cmd.Parameters.AddWithValue("@sname", TxtNamev.Text)
             cmd.Parameters.AddWithValue("@sfam", TxtFamv.Text)
-            cmd.Parameters.AddWithValue("@scode", TxtCodev.Text)
+            cmd.Parameters.AddWithValue("@scode", If(oldscode = "", TxtCodev.Text, oldscode))
             cmd.ExecuteNonQuery()
+            cnn.Close()
+            oldscode = ""
             MsgBox("اطلاعات ویرایش  شد", MsgBoxStyle.SystemModal, "ویرایش")
             TxtCodev.Text = ""
             TxtNamev.Text = ""
             TxtFamv.Text = ""
         Catch ex As Exception
-            MsgBox("مشخصات را کامل وارد کنید ", MsgBoxStyle.SystemModal, "مشخصات فروشنده")
+            MsgBox("مشخصات را کامل وارد کنید " & vbCrLf & ex.Message, MsgBoxStyle.SystemModal, "مشخصات فروشنده")
         End Try
     End Sub
 
@@ -326,7 +337,9 @@ Public Class FrmSeller
     Private Sub DataGridView4_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView4.CellContentClick
         Dim scode As String
         ' Column 0 is the scode column, first in the designer's AddRange. CellContentClick fires
-        ' only when the text in a cell is clicked, not the empty part of the cell.
+        ' only when the text in a cell is clicked, not the empty part of the cell. A click on the
+        ' header or on the blank new-row line loads nothing.
+        If e.RowIndex < 0 OrElse DataGridView4.Rows(e.RowIndex).IsNewRow Then Exit Sub
         scode = DataGridView4.Item(0, e.RowIndex).Value
 
         Dim cnn As New OleDbConnection
@@ -349,13 +362,16 @@ Public Class FrmSeller
         Else
             dr.Read()
             TxtCodev.Text = dr("scode")
-            TxtNamev.Text = dr("sname")
-            TxtFamv.Text = dr("sfam")
+            TxtNamev.Text = dr("sname") & ""
+            TxtFamv.Text = dr("sfam") & ""
         End If
+        oldscode = TxtCodev.Text
+        cnn.Close()
     End Sub
 
     Private Sub DataGridView5_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView5.CellContentClick
         Dim scode As String
+        If e.RowIndex < 0 OrElse DataGridView5.Rows(e.RowIndex).IsNewRow Then Exit Sub
         scode = DataGridView5.Item(0, e.RowIndex).Value
 
         Dim cnn As New OleDbConnection
@@ -378,9 +394,10 @@ Public Class FrmSeller
         Else
             dr.Read()
             TxtCoded.Text = dr("scode")
-            TxtNamed.Text = dr("sname")
-            TxtFamd.Text = dr("sfam")
+            TxtNamed.Text = dr("sname") & ""
+            TxtFamd.Text = dr("sfam") & ""
         End If
+        cnn.Close()
     End Sub
 
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick

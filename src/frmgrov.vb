@@ -1,6 +1,9 @@
 Imports System.Data.OleDb
 Public Class FrmGrov
 
+    ' The code of the deposit item last loaded on the edit tab, which the edit keys on.
+    Private oldgcode As String
+
     ''' <summary>
     ''' Setting DialogResult closes a form shown with ShowDialog. All three cancel buttons return
     ''' OK.
@@ -34,14 +37,15 @@ Public Class FrmGrov
             cm.Parameters.AddWithValue("@Gcode", TxtCode.Text)
             cm.Parameters.AddWithValue("@Gname", TxtName.Text)
             cm.ExecuteNonQuery()
+            Connection.Close()
 
             MsgBox("اطلاعات ثبت شد")
             TxtCode.Text = ""
             TxtName.Text = ""
         Catch ex As Exception
             ' Every exception from opening, inserting or converting shows this same message,
-            ' whatever the real cause.
-            MsgBox("مشخصات را کامل وارد کنید ", MsgBoxStyle.SystemModal, "مشخصات گرو")
+            ' followed by the real cause.
+            MsgBox("مشخصات را کامل وارد کنید " & vbCrLf & ex.Message, MsgBoxStyle.SystemModal, "مشخصات گرو")
         End Try
     End Sub
  
@@ -67,6 +71,7 @@ Public Class FrmGrov
 
             Else : MsgBox("کد گرو تکراری می باشد", MsgBoxStyle.SystemModal, "کد گرو")
             End If
+            Connection.Close()
         End If
     End Sub
 
@@ -101,21 +106,23 @@ Public Class FrmGrov
             Connection.Open()
             cm = New OleDbCommand
             ' The placeholders are positional in OLE DB, so the three parameters must be added in
-            ' the order of the ? marks. Their names are ignored. Both the new value and the WHERE
-            ' value are taken from TxtCodeE.
+            ' the order of the ? marks. Their names are ignored. The new value is taken from
+            ' TxtCodeE and the WHERE value is the code last loaded, or TxtCodeE with none loaded.
             s = "Update  TblGROV  SET Gcode =?,gname=? WHERE gcode=?"
             cm.Connection = Connection
             cm.CommandText = s
             cm.Parameters.AddWithValue("@Gcode", TxtCodeE.Text)
             cm.Parameters.AddWithValue("@gname", TxtNameE.Text)
-            cm.Parameters.AddWithValue("@gcodeWhere", TxtCodeE.Text)
+            cm.Parameters.AddWithValue("@gcodeWhere", If(oldgcode = "", TxtCodeE.Text, oldgcode))
             cm.ExecuteNonQuery()
+            Connection.Close()
+            oldgcode = ""
 
             MsgBox("اطلاعات ویرایش  شد", MsgBoxStyle.SystemModal, "ویرایش")
             TxtCodeE.Text = ""
             TxtNameE.Text = ""
         Catch ex As Exception
-            MsgBox("مشخصات را کامل وارد کنید ", MsgBoxStyle.SystemModal, "مشخصات گرو")
+            MsgBox("مشخصات را کامل وارد کنید " & vbCrLf & ex.Message, MsgBoxStyle.SystemModal, "مشخصات گرو")
         End Try
     End Sub
 
@@ -148,9 +155,11 @@ Public Class FrmGrov
             ' into the boxes.
             d.Read()
             TxtCodeE.Text = d("gcode")
-            TxtNameE.Text = d("gname")
+            TxtNameE.Text = d("gname") & ""
 
         End If
+        oldgcode = TxtCodeE.Text
+        Connection.Close()
 
     End Sub
 
@@ -178,9 +187,10 @@ Public Class FrmGrov
         Else
             d.Read()
             TxtCodeD.Text = d("gcode")
-            TxtNameD.Text = d("gname")
+            TxtNameD.Text = d("gname") & ""
 
         End If
+        Connection.Close()
 
     End Sub
 
@@ -203,6 +213,7 @@ Public Class FrmGrov
         cm.CommandText = s
         cm.Parameters.AddWithValue("@gcode", TxtCodeD.Text)
         cm.ExecuteNonQuery()
+        Connection.Close()
         MsgBox("OK DELETE")
         TxtCodeD.Text = ""
         TxtNameD.Text = ""
@@ -291,7 +302,9 @@ Public Class FrmGrov
     Private Sub DataGridView2_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellContentClick
 
         ' Column 0 is the code column because of the order in the designer's AddRange. If the
-        ' columns are reordered, this index must change too.
+        ' columns are reordered, this index must change too. A click on the header or on the
+        ' blank new-row line loads nothing.
+        If e.RowIndex < 0 OrElse DataGridView2.Rows(e.RowIndex).IsNewRow Then Exit Sub
         Dim x As String = DataGridView2.Item(0, e.RowIndex).Value
 
         Dim Connection As New OleDbConnection
@@ -314,11 +327,14 @@ Public Class FrmGrov
         Else
             d.Read()
             TxtCodeE.Text = d("gcode")
-            TxtNameE.Text = d("gname")
+            TxtNameE.Text = d("gname") & ""
         End If
+        oldgcode = TxtCodeE.Text
+        Connection.Close()
     End Sub
 
     Private Sub DataGridView3_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellContentClick
+        If e.RowIndex < 0 OrElse DataGridView3.Rows(e.RowIndex).IsNewRow Then Exit Sub
         Dim x As String = DataGridView3.Item(0, e.RowIndex).Value
 
         Dim Connection As New OleDbConnection
@@ -341,8 +357,9 @@ Public Class FrmGrov
         Else
             d.Read()
             TxtCodeD.Text = d("gcode")
-            TxtNameD.Text = d("gname")
+            TxtNameD.Text = d("gname") & ""
         End If
+        Connection.Close()
     End Sub
 
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick

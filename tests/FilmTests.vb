@@ -32,20 +32,22 @@ Public Class FilmTests
         Answer(AddressOf form.BtnOk.PerformClick)
         form.TxtCode.Text = "x"
         Answer(AddressOf form.BtnOk.PerformClick)
-        Assert.Equal({"کد فیلم تکراری می باشد", "مشخصات فیلم را کامل وارد کنید ", "مشخصات فیلم را کامل وارد کنید "}, Shown)
+        Assert.Equal("کد فیلم تکراری می باشد", Shown(0))
+        Assert.All(Shown.Skip(1), Sub(m) Assert.StartsWith("مشخصات فیلم را کامل وارد کنید " & vbCrLf, m))
         Assert.Equal({Film}, Rows("SELECT * FROM TBLfilme"))
     End Sub
 
     <Fact>
-    Sub AFilmFoundByCodeIsEdited()
+    Sub AFilmFoundByCodeIsEditedCodeAndAll()
         Dim form = OpenFilms()
         form.TabControl1.SelectedTab = form.TabPage2
         Answer(AddressOf form.BtnSerchE.PerformClick, "3")
         Assert.Equal("Hatami", form.TxtActorE.Text)
+        form.TxtCodeE.Text = "4"
         form.TxtCountE.Text = "9"
         Answer(AddressOf form.BtnOkE.PerformClick)
         Assert.Equal({Prompt, "اطلاعات ویرایش  شد"}, Shown)
-        Assert.Equal({"3|Leila|Mehrjui|Hatami|9"}, Rows("SELECT * FROM TBLfilme"))
+        Assert.Equal({"4|Leila|Mehrjui|Hatami|9"}, Rows("SELECT * FROM TBLfilme"))
     End Sub
 
     <Fact>
@@ -56,6 +58,7 @@ Public Class FilmTests
         Assert.Equal({Prompt, "رکورد مورد نظر یافت نشد "}, Shown)
         Assert.Equal("", form.TxtCodeE.Text)
         ClickCell(form.DataGridView2, 0)
+        Answer(Sub() ClickCell(form.DataGridView2, form.DataGridView2.NewRowIndex))
         Assert.Equal("Leila", form.TxtNameE.Text)
     End Sub
 
@@ -64,6 +67,7 @@ Public Class FilmTests
         Dim form = OpenFilms()
         form.TabControl1.SelectedTab = form.TabPage3
         ClickCell(form.DataGridView3, 0)
+        Answer(Sub() ClickCell(form.DataGridView3, form.DataGridView3.NewRowIndex))
         Assert.Equal("Mehrjui", form.TxtDirD.Text)
         Answer(AddressOf form.BtnDel.PerformClick, "No")
         Assert.Equal({Film}, Rows("SELECT * FROM TBLfilme"))

@@ -28,20 +28,22 @@ Public Class GrovTests
         Answer(AddressOf form.BtnOk.PerformClick)
         form.TxtCode.Text = "x"
         Answer(AddressOf form.BtnOk.PerformClick)
-        Assert.Equal({"کد گرو تکراری می باشد", "مشخصات را کامل وارد کنید ", "مشخصات را کامل وارد کنید "}, Shown)
+        Assert.Equal("کد گرو تکراری می باشد", Shown(0))
+        Assert.All(Shown.Skip(1), Sub(m) Assert.StartsWith("مشخصات را کامل وارد کنید " & vbCrLf, m))
         Assert.Equal({"9|Passport"}, Rows("SELECT * FROM TblGrov"))
     End Sub
 
     <Fact>
-    Sub ADepositItemFoundByCodeIsEdited()
+    Sub ADepositItemFoundByCodeIsEditedCodeAndAll()
         Dim form = OpenItems()
         form.TabControl1.SelectedTab = form.TabPage2
         Answer(AddressOf form.BtnSerch.PerformClick, "9")
         Assert.Equal("Passport", form.TxtNameE.Text)
+        form.TxtCodeE.Text = "8"
         form.TxtNameE.Text = "ID card"
         Answer(AddressOf form.BtnOkE.PerformClick)
         Assert.Equal({Prompt, "اطلاعات ویرایش  شد"}, Shown)
-        Assert.Equal({"9|ID card"}, Rows("SELECT * FROM TblGrov"))
+        Assert.Equal({"8|ID card"}, Rows("SELECT * FROM TblGrov"))
     End Sub
 
     <Fact>
@@ -52,6 +54,7 @@ Public Class GrovTests
         Assert.Equal({Prompt, "رکورد مورد نظر یافت نشد "}, Shown)
         Assert.Equal("", form.TxtCodeE.Text)
         ClickCell(form.DataGridView2, 0)
+        Answer(Sub() ClickCell(form.DataGridView2, form.DataGridView2.NewRowIndex))
         Assert.Equal("Passport", form.TxtNameE.Text)
     End Sub
 
@@ -60,6 +63,7 @@ Public Class GrovTests
         Dim form = OpenItems()
         form.TabControl1.SelectedTab = form.TabPage3
         ClickCell(form.DataGridView3, 0)
+        Answer(Sub() ClickCell(form.DataGridView3, form.DataGridView3.NewRowIndex))
         Assert.Equal("Passport", form.TxtNameD.Text)
         Answer(AddressOf form.BtnOkD.PerformClick, "No")
         Assert.Single(Rows("SELECT * FROM TblGrov"))

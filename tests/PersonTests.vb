@@ -32,21 +32,24 @@ Public Class PersonTests
         Answer(Sub() PressEnter(form.TxtCode))
         form.TxtName.Text = "Sara"
         Answer(AddressOf form.BtnOk.PerformClick)
-        Assert.Equal({"کد مشتری تکراری می باشد", "مشخصات مشتری را کامل وارد کنید "}, Shown)
+        Assert.Equal("کد مشتری تکراری می باشد", Shown(0))
+        Assert.StartsWith("مشخصات مشتری را کامل وارد کنید " & vbCrLf, Shown(1))
         Assert.Equal({"1|Ali|Rezai|555|Tehran"}, Rows("SELECT * FROM TBLperson"))
     End Sub
 
     <Fact>
-    Sub ACustomerFoundByCodeIsEdited()
+    Sub ACustomerFoundByCodeIsEditedCodeAndAll()
         AddAli()
         Dim form = Open(Of FrmPerson)()
         form.TabControl1.SelectedTab = form.TabPage2
         Answer(AddressOf form.BtnSerch.PerformClick, "1")
+        Answer(Sub() ClickCell(form.DataGridView2, form.DataGridView2.NewRowIndex))
         Assert.Equal("Rezai", form.TxtFamv.Text)
+        form.TxtCodev.Text = "2"
         form.TxtTelv.Text = "999"
         Answer(AddressOf form.BtnOkv.PerformClick)
         Assert.Equal({"کد مشتری را وارد کنید ", "اطلاعات ویرایش  شد"}, Shown)
-        Assert.Equal({"1|Ali|Rezai|999|Tehran"}, Rows("SELECT * FROM TBLperson"))
+        Assert.Equal({"2|Ali|Rezai|999|Tehran"}, Rows("SELECT * FROM TBLperson"))
     End Sub
 
     <Fact>

@@ -30,20 +30,22 @@ Public Class SellerTests
         Answer(AddressOf form.BtnOk.PerformClick)
         form.TxtCode.Text = "x"
         Answer(AddressOf form.BtnOk.PerformClick)
-        Assert.Equal({"کد فروشنده تکراری می باشد", "مشخصات را کامل وارد کنید ", "مشخصات را کامل وارد کنید "}, Shown)
+        Assert.Equal("کد فروشنده تکراری می باشد", Shown(0))
+        Assert.All(Shown.Skip(1), Sub(m) Assert.StartsWith("مشخصات را کامل وارد کنید " & vbCrLf, m))
         Assert.Equal({Seller}, Rows("SELECT * FROM TBLseller"))
     End Sub
 
     <Fact>
-    Sub ASellerFoundByCodeIsEdited()
+    Sub ASellerFoundByCodeIsEditedCodeAndAll()
         Dim form = OpenSellers()
         form.TabControl1.SelectedTab = form.TabPage2
         Answer(AddressOf form.BtnSerchv.PerformClick, "5")
         Assert.Equal("Reza", form.TxtNamev.Text)
+        form.TxtCodev.Text = "6"
         form.TxtFamv.Text = "Ahmadian"
         Answer(AddressOf form.BtnOkv.PerformClick)
         Assert.Equal({Prompt, "اطلاعات ویرایش  شد"}, Shown)
-        Assert.Equal({"5|Reza|Ahmadian"}, Rows("SELECT * FROM TBLseller"))
+        Assert.Equal({"6|Reza|Ahmadian"}, Rows("SELECT * FROM TBLseller"))
     End Sub
 
     <Fact>
@@ -54,6 +56,7 @@ Public Class SellerTests
         Assert.Equal({Prompt, "رکورد مورد نظر یافت نشد "}, Shown)
         Assert.Equal("", form.TxtCodev.Text)
         ClickCell(form.DataGridView4, 0)
+        Answer(Sub() ClickCell(form.DataGridView4, form.DataGridView4.NewRowIndex))
         Assert.Equal("Ahmadi", form.TxtFamv.Text)
     End Sub
 
@@ -62,6 +65,7 @@ Public Class SellerTests
         Dim form = OpenSellers()
         form.TabControl1.SelectedTab = form.TabPage3
         ClickCell(form.DataGridView5, 0)
+        Answer(Sub() ClickCell(form.DataGridView5, form.DataGridView5.NewRowIndex))
         Assert.Equal("Reza", form.TxtNamed.Text)
         Answer(AddressOf form.BtnDel.PerformClick, "No")
         Assert.Equal({Seller}, Rows("SELECT * FROM TBLseller"))

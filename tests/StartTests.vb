@@ -16,7 +16,7 @@ Public Class StartTests
         IO.File.Delete("cdcloob.mdb")
         form.TxtCode.Text = "1"
         Answer(AddressOf form.BtnOk.PerformClick)
-        Assert.Equal({"مشخصات را کامل وارد کنید "}, Shown)
+        Assert.StartsWith("مشخصات را کامل وارد کنید " & vbCrLf, Shown.Single())
         Assert.False(IO.File.Exists("cdcloob.mdb"))
     End Sub
 
