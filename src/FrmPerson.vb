@@ -168,9 +168,9 @@ Public Class FrmPerson
     End Sub
 
     Private Sub BtnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOk.Click
+        Dim cn As New OleDbConnection
 
         Try
-            Dim cn As New OleDbConnection
             Dim cm As New OleDbCommand
 
             cn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=cdcloob.mdb"
@@ -200,6 +200,7 @@ Public Class FrmPerson
             TxtTel.Text = ""
             TxtAdress.Text = ""
         Catch ex As Exception
+            cn.Close()
             ' Every failure reaches this handler, whatever its cause, and shows the same "fill in
             ' all details" message, followed by the cause.
             MsgBox("مشخصات مشتری را کامل وارد کنید " & vbCrLf & ex.Message, MsgBoxStyle.SystemModal, "مشخصات مشتری")
@@ -260,9 +261,9 @@ Public Class FrmPerson
     End Sub
 
     Private Sub BtnOkv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOkv.Click
+        Dim cn As New OleDbConnection
 
         Try
-            Dim cn As New OleDbConnection
             Dim cm As New OleDbCommand
             cn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=cdcloob.mdb"
 
@@ -296,6 +297,7 @@ Public Class FrmPerson
             TxtTelv.Text = ""
             TxtAdressv.Text = ""
         Catch ex As Exception
+            cn.Close()
             MsgBox("مشخصات مشتری را کامل وارد کنید " & vbCrLf & ex.Message, MsgBoxStyle.SystemModal, "مشخصات مشتری")
         End Try
 

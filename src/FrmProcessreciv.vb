@@ -92,6 +92,8 @@ Public Class FrmProcessreciv
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim cn As OleDbConnection
+        cn = New OleDbConnection
         Try
             ' The new stock is the shown stock plus the returned count, for example 3 + 2 = 5. Val
             ' counts an empty box as 0. This runs before the update so that txtm holds the value
@@ -100,8 +102,6 @@ Public Class FrmProcessreciv
             Dim s1 As String
             s1 = TextBox6.Text + "/" + TextBox5.Text + "/" + TextBox4.Text
 
-            Dim cn As OleDbConnection
-            cn = New OleDbConnection
             Dim strc As String = "provider=microsoft.jet.oledb.4.0;data source=cdcloob.mdb"
             cn.ConnectionString = strc
             cn.Open()
@@ -139,6 +139,7 @@ Public Class FrmProcessreciv
             DataGridView1.Refresh()
 
         Catch ex As Exception
+            cn.Close()
             ' The stock was raised above but not stored.
             txtm.Text = Val(txtm.Text) - Val(Txtcount.Text)
             MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.SystemModal, "ویرایش")

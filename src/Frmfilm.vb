@@ -67,8 +67,8 @@ Public Class FrmFilm
         Dim cn As OleDb.OleDbConnection
         Dim cmd As OleDb.OleDbCommand
         Dim sqh As String
+        cn = New OleDb.OleDbConnection()
         Try
-            cn = New OleDb.OleDbConnection()
             cn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=cdcloob.mdb"
             cn.Open()
             cmd = New OleDb.OleDbCommand
@@ -95,6 +95,7 @@ Public Class FrmFilm
             ' tab's Enter handler.
             DataGridView1.Refresh()
         Catch ex As Exception
+            cn.Close()
             ' Every failure ends here, not only missing fields: a failed open, a rejected value or
             ' a refused insert all show the same message, followed by the cause.
             MsgBox("مشخصات فیلم را کامل وارد کنید " & vbCrLf & ex.Message, MsgBoxStyle.SystemModal, "مشخصات فیلم")
@@ -116,15 +117,16 @@ Public Class FrmFilm
             cmd.CommandText = sqh
             cmd.Parameters.AddWithValue("fcode", TxtCode.Text)
             dr = cmd.ExecuteReader
-            cn.Close()
             ' No row means the code is free, so focus moves to the name box. On a match the
             ' message shows and focus stays on the code box for a new code.
             If dr.HasRows = False Then
+                cn.Close()
                 TxtName.Select()
                 Exit Sub
             Else
                 MsgBox("کد فیلم تکراری می باشد", MsgBoxStyle.SystemModal, "کد فیلم")
             End If
+            cn.Close()
         End If
     End Sub
 
@@ -163,8 +165,8 @@ Public Class FrmFilm
         Dim cn As OleDb.OleDbConnection
         Dim cmd As OleDb.OleDbCommand
         Dim sqh As String
+        cn = New OleDb.OleDbConnection()
         Try
-            cn = New OleDb.OleDbConnection()
             cn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=cdcloob.mdb"
             cn.Open()
             cmd = New OleDb.OleDbCommand
@@ -193,6 +195,7 @@ Public Class FrmFilm
             TxtCountE.Text = ""
             DataGridView2.Refresh()
         Catch ex As Exception
+            cn.Close()
             MsgBox("مشخصات فیلم را کامل وارد کنید " & vbCrLf & ex.Message, MsgBoxStyle.SystemModal, "مشخصات فیلم")
         End Try
     End Sub

@@ -126,8 +126,8 @@ Public Class FrmSeller
     End Sub
 
     Private Sub BtnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOk.Click
+        Dim cnn As New OleDbConnection
         Try
-            Dim cnn As New OleDbConnection
             cnn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=cdcloob.mdb"
             cnn.Open()
 
@@ -148,6 +148,7 @@ Public Class FrmSeller
             TxtFam.Text = ""
 
         Catch ex As Exception
+            cnn.Close()
             ' Every exception lands here, including a failed open or a rejected insert, and all of
             ' them show the same incomplete-input message, followed by the cause. The boxes are
             ' cleared only after a successful insert.
@@ -246,8 +247,8 @@ Public Class FrmSeller
     End Sub
 
     Private Sub BtnOkv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOkv.Click
+        Dim cnn As New OleDbConnection
         Try
-            Dim cnn As New OleDbConnection
             cnn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=cdcloob.mdb"
             cnn.Open()
             Dim cmd As New OleDbCommand
@@ -272,6 +273,7 @@ Public Class FrmSeller
             TxtNamev.Text = ""
             TxtFamv.Text = ""
         Catch ex As Exception
+            cnn.Close()
             MsgBox("مشخصات را کامل وارد کنید " & vbCrLf & ex.Message, MsgBoxStyle.SystemModal, "مشخصات فروشنده")
         End Try
     End Sub

@@ -21,8 +21,8 @@ Public Class FrmGrov
     End Sub
 
     Private Sub BtnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOk.Click
+        Dim Connection As New OleDbConnection
         Try
-            Dim Connection As New OleDbConnection
             Dim s, s1 As String
             Dim cm As OleDbCommand
             s1 = "provider=microsoft.jet.oledb.4.0;data source=cdcloob.mdb"
@@ -43,6 +43,7 @@ Public Class FrmGrov
             TxtCode.Text = ""
             TxtName.Text = ""
         Catch ex As Exception
+            Connection.Close()
             ' Every exception from opening, inserting or converting shows this same message,
             ' followed by the real cause.
             MsgBox("مشخصات را کامل وارد کنید " & vbCrLf & ex.Message, MsgBoxStyle.SystemModal, "مشخصات گرو")
@@ -97,8 +98,8 @@ Public Class FrmGrov
     End Sub
  
     Private Sub BtnOkE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOkE.Click
+        Dim Connection As New OleDbConnection
         Try
-            Dim Connection As New OleDbConnection
             Dim s, s1 As String
             Dim cm As OleDbCommand
             s1 = "provider=microsoft.jet.oledb.4.0;data source=cdcloob.mdb"
@@ -122,6 +123,7 @@ Public Class FrmGrov
             TxtCodeE.Text = ""
             TxtNameE.Text = ""
         Catch ex As Exception
+            Connection.Close()
             MsgBox("مشخصات را کامل وارد کنید " & vbCrLf & ex.Message, MsgBoxStyle.SystemModal, "مشخصات گرو")
         End Try
     End Sub
