@@ -51,7 +51,7 @@ Public Class FilmTests
     End Sub
 
     <Fact>
-    Sub AnUnknownCodeIsNotFoundAndAGridClickFillsTheBoxes()
+    Sub AnUnknownCodeIsNotFoundAGridClickFillsTheBoxesAndEmptyFieldsShowEmpty()
         Dim form = OpenFilms()
         form.TabControl1.SelectedTab = form.TabPage2
         Answer(AddressOf form.BtnSerchE.PerformClick, "4")
@@ -60,6 +60,9 @@ Public Class FilmTests
         ClickCell(form.DataGridView2, 0)
         Answer(Sub() ClickCell(form.DataGridView2, form.DataGridView2.NewRowIndex))
         Assert.Equal("Leila", form.TxtNameE.Text)
+        Exec("INSERT INTO TBLfilme (fcode) VALUES (4)")
+        Answer(AddressOf form.BtnSerchE.PerformClick, "4")
+        Assert.Equal({"4", ""}, {form.TxtCodeE.Text, form.TxtCountE.Text})
     End Sub
 
     <Fact>

@@ -47,7 +47,7 @@ Public Class GrovTests
     End Sub
 
     <Fact>
-    Sub AnUnknownCodeIsNotFoundAndAGridClickFillsTheBoxes()
+    Sub AnUnknownCodeIsNotFoundAGridClickFillsTheBoxesAndEmptyFieldsShowEmpty()
         Dim form = OpenItems()
         form.TabControl1.SelectedTab = form.TabPage2
         Answer(AddressOf form.BtnSerch.PerformClick, "1")
@@ -56,6 +56,9 @@ Public Class GrovTests
         ClickCell(form.DataGridView2, 0)
         Answer(Sub() ClickCell(form.DataGridView2, form.DataGridView2.NewRowIndex))
         Assert.Equal("Passport", form.TxtNameE.Text)
+        Exec("INSERT INTO TblGrov (gcode) VALUES (1)")
+        Answer(AddressOf form.BtnSerch.PerformClick, "1")
+        Assert.Equal({"1", ""}, {form.TxtCodeE.Text, form.TxtNameE.Text})
     End Sub
 
     <Fact>

@@ -53,13 +53,16 @@ Public Class PersonTests
     End Sub
 
     <Fact>
-    Sub AnUnknownCodeIsNotFound()
+    Sub AnUnknownCodeIsNotFoundAndEmptyFieldsShowEmpty()
         AddAli()
         Dim form = Open(Of FrmPerson)()
         form.TabControl1.SelectedTab = form.TabPage2
         Answer(AddressOf form.BtnSerch.PerformClick, "2")
         Assert.Equal({"کد مشتری را وارد کنید ", NotFound}, Shown)
         Assert.Equal("", form.TxtNamev.Text)
+        Exec("INSERT INTO TBLperson (pcode) VALUES (2)")
+        Answer(AddressOf form.BtnSerch.PerformClick, "2")
+        Assert.Equal({"2", ""}, {form.TxtCodev.Text, form.TxtAdressv.Text})
     End Sub
 
     <Fact>

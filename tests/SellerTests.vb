@@ -49,7 +49,7 @@ Public Class SellerTests
     End Sub
 
     <Fact>
-    Sub AnUnknownCodeIsNotFoundAndAGridClickFillsTheBoxes()
+    Sub AnUnknownCodeIsNotFoundAGridClickFillsTheBoxesAndEmptyFieldsShowEmpty()
         Dim form = OpenSellers()
         form.TabControl1.SelectedTab = form.TabPage2
         Answer(AddressOf form.BtnSerchv.PerformClick, "7")
@@ -58,6 +58,9 @@ Public Class SellerTests
         ClickCell(form.DataGridView4, 0)
         Answer(Sub() ClickCell(form.DataGridView4, form.DataGridView4.NewRowIndex))
         Assert.Equal("Ahmadi", form.TxtFamv.Text)
+        Exec("INSERT INTO TBLseller (scode) VALUES (7)")
+        Answer(AddressOf form.BtnSerchv.PerformClick, "7")
+        Assert.Equal({"7", ""}, {form.TxtCodev.Text, form.TxtFamv.Text})
     End Sub
 
     <Fact>
