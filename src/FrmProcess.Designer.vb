@@ -36,7 +36,7 @@ Partial Class FrmProcess
         Me.Label6 = New System.Windows.Forms.Label
         Me.Label7 = New System.Windows.Forms.Label
         Me.Label8 = New System.Windows.Forms.Label
-        Me.CmdGrove = New System.Windows.Forms.ComboBox
+        Me.CmbGrove = New System.Windows.Forms.ComboBox
         Me.TxtGrove = New System.Windows.Forms.TextBox
         Me.TxtCount = New System.Windows.Forms.TextBox
         Me.Label9 = New System.Windows.Forms.Label
@@ -213,13 +213,13 @@ Partial Class FrmProcess
         Me.Label8.TabIndex = 12
         Me.Label8.Text = "نام گرو"
         '
-        'CmdGrove
+        'CmbGrove
         '
-        Me.CmdGrove.FormattingEnabled = True
-        Me.CmdGrove.Location = New System.Drawing.Point(324, 184)
-        Me.CmdGrove.Name = "CmdGrove"
-        Me.CmdGrove.Size = New System.Drawing.Size(82, 24)
-        Me.CmdGrove.TabIndex = 13
+        Me.CmbGrove.FormattingEnabled = True
+        Me.CmbGrove.Location = New System.Drawing.Point(324, 184)
+        Me.CmbGrove.Name = "CmbGrove"
+        Me.CmbGrove.Size = New System.Drawing.Size(82, 24)
+        Me.CmbGrove.TabIndex = 13
         '
         'TxtGrove
         '
@@ -447,7 +447,7 @@ Partial Class FrmProcess
         Me.GroupBox1.Controls.Add(Me.Label9)
         Me.GroupBox1.Controls.Add(Me.TxtCount)
         Me.GroupBox1.Controls.Add(Me.TxtGrove)
-        Me.GroupBox1.Controls.Add(Me.CmdGrove)
+        Me.GroupBox1.Controls.Add(Me.CmbGrove)
         Me.GroupBox1.Controls.Add(Me.Label8)
         Me.GroupBox1.Controls.Add(Me.Label7)
         Me.GroupBox1.Controls.Add(Me.Label6)
@@ -519,7 +519,7 @@ Partial Class FrmProcess
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
-    Friend WithEvents CmdGrove As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbGrove As System.Windows.Forms.ComboBox
     Friend WithEvents TxtGrove As System.Windows.Forms.TextBox
     Friend WithEvents TxtCount As System.Windows.Forms.TextBox
     Friend WithEvents Label9 As System.Windows.Forms.Label

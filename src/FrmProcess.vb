@@ -8,7 +8,7 @@ Public Class FrmProcess
     ''' Setting DialogResult closes the form when it was opened with ShowDialog. The caller gets OK
     ''' here too, the same result it would get from any other close.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancel.Click
+    Private Sub BtnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancel.Click
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
@@ -45,9 +45,7 @@ Public Class FrmProcess
         Dim strSQL1 As String
         Dim strConnection1 As String = "provider=microsoft.jet.oledb.4.0;" & _
                 "data source=cdcloob.mdb"
-        ' This reuses the first connection string. Both strings hold the same text, so the same
-        ' file is opened.
-        objConnect1.ConnectionString = strConnection
+        objConnect1.ConnectionString = strConnection1
         objConnect1.Open()
         objcommand1 = New OleDbCommand
         strSQL1 = "SELECT * FROM  TBLfilme"
@@ -96,7 +94,7 @@ Public Class FrmProcess
         objDataReader3 = objcommand3.ExecuteReader
         If objDataReader3.HasRows = True Then
             Do While objDataReader3.Read
-                CmdGrove.Items.Add(objDataReader3("GCODE"))
+                CmbGrove.Items.Add(objDataReader3("GCODE"))
 
             Loop
         End If
@@ -143,7 +141,7 @@ Public Class FrmProcess
     ''' </summary>
     Private Sub TxtSeller_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtSeller.KeyDown
         If e.KeyCode = Keys.Enter Then
-            CmdGrove.Select()
+            CmbGrove.Select()
         End If
     End Sub
     Private Sub TxtGrove_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtGrove.KeyDown
@@ -160,7 +158,7 @@ Public Class FrmProcess
     Private Sub BtnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOk.Click
         ' Take-out date, built from the year, month and day boxes under "تاریخ بردن فیلم". The
         ' parts are joined as typed, with no padding or checks. Empty boxes give "//".
-        Dim RasiveDate As String = Me.TextBox1.Text + "/" + Me.TextBox2.Text + "/" + Me.TextBox3.Text
+        Dim Datego As String = Me.TextBox1.Text + "/" + Me.TextBox2.Text + "/" + Me.TextBox3.Text
         ' Return date, built the same way from its year, month and day boxes (TextBox6, 5, 4 in
         ' that order).
         Dim Daterasiv As String = Me.TextBox6.Text + "/" + Me.TextBox5.Text + "/" + Me.TextBox4.Text
@@ -195,12 +193,12 @@ Public Class FrmProcess
         Command.Parameters.AddWithValue("?", Me.TxtSeller.Text)
         Command.Parameters.AddWithValue("?", Me.TxtCount.Text)
         Command.Parameters.AddWithValue("?", Me.TxtPay.Text)
-        Command.Parameters.AddWithValue("?", Me.CmdGrove.Text)
+        Command.Parameters.AddWithValue("?", Me.CmbGrove.Text)
         Command.Parameters.AddWithValue("?", Me.TxtGrove.Text)
         ' The receipt flag is stored as a Boolean in rasid.
         Command.Parameters.AddWithValue("?", CheckBox1.Checked)
         ' Take-out date goes to datego and return date to daterasiv.
-        Command.Parameters.AddWithValue("?", RasiveDate)
+        Command.Parameters.AddWithValue("?", Datego)
         Command.Parameters.AddWithValue("?", Daterasiv)
         Command.Connection = Connection
         Command.CommandText = Sql
@@ -216,7 +214,7 @@ Public Class FrmProcess
         Me.CmbSeller.Text = ""
         Me.TxtSeller.Text = ""
         Me.TxtPay.Text = ""
-        Me.CmdGrove.Text = ""
+        Me.CmbGrove.Text = ""
         Me.TxtGrove.Text = ""
         TextBox1.Text = ""
         TextBox2.Text = ""
@@ -282,7 +280,7 @@ Public Class FrmProcess
 
     End Sub
 
-    Private Sub CmdGrove_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmdGrove.SelectedIndexChanged
+    Private Sub CmbGrove_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmbGrove.SelectedIndexChanged
         Dim strConnection1 As String = "provider=microsoft.jet.oledb.4.0;" & _
                          "data source=cdcloob.mdb"
         Dim objConnect As New OleDbConnection
@@ -294,7 +292,7 @@ Public Class FrmProcess
 
         objcommand = New OleDbCommand
         strSQL = "SELECT * FROM  TblGrov where gcode= ?"
-        objcommand.Parameters.AddWithValue("?", CmdGrove.Text)
+        objcommand.Parameters.AddWithValue("?", CmbGrove.Text)
         objcommand.Connection = objConnect
         objcommand.CommandText = strSQL
         objDataReader = objcommand.ExecuteReader
@@ -353,7 +351,7 @@ Public Class FrmProcess
         objConnect.ConnectionString = strConnection1
         objConnect.Open()
         objcommand = New OleDbCommand
-        Me.Txtm.Text = (((Me.Txtm.Text) - (Me.TxtCount.Text)))
+        Me.Txtm.Text = Me.Txtm.Text - Me.TxtCount.Text
         strSQL = "update tblfilme set fcount=? "
         objcommand.Parameters.AddWithValue("?", Txtm.Text)
         objcommand.Connection = objConnect
@@ -371,7 +369,7 @@ Public Class FrmProcess
         objConnect.ConnectionString = strConnection1
         objConnect.Open()
         objcommand = New OleDbCommand
-        Me.Txtm.Text = (((Me.Txtm.Text) - (Me.TxtCount.Text)))
+        Me.Txtm.Text = Me.Txtm.Text - Me.TxtCount.Text
         strSQL = "update tblfilme set fcount=?, fname=? ,where fcode= ?"
         objcommand.Parameters.AddWithValue("?", Txtm.Text)
         objcommand.Parameters.AddWithValue("?", TxtFilme.Text)

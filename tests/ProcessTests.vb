@@ -18,11 +18,11 @@ Public Class ProcessTests
     Sub ThePickersListTheCodesAndShowTheirNames()
         AddAll()
         Dim form = Open(Of FrmProcess)()
-        For Each picker In {form.CmbPerson, form.CmbFilme, form.CmbSeller, form.CmdGrove}
+        For Each picker In {form.CmbPerson, form.CmbFilme, form.CmbSeller, form.CmbGrove}
             Assert.Equal(1, picker.Items.Count)
             picker.SelectedIndex = 0
         Next
-        Assert.Equal({"1", "3", "5", "9"}, {form.CmbPerson.Text, form.CmbFilme.Text, form.CmbSeller.Text, form.CmdGrove.Text})
+        Assert.Equal({"1", "3", "5", "9"}, {form.CmbPerson.Text, form.CmbFilme.Text, form.CmbSeller.Text, form.CmbGrove.Text})
         Assert.Equal({"Ali Rezai", "Leila", "2", "Reza Ahmadi", "Passport"},
                      {form.Txtperson.Text, form.TxtFilme.Text, form.Txtm.Text, form.TxtSeller.Text, form.TxtGrove.Text})
     End Sub
@@ -48,7 +48,7 @@ Public Class ProcessTests
     Sub SavingStoresTheRental()
         AddAll()
         Dim form = Open(Of FrmProcess)()
-        For Each picker In {form.CmbPerson, form.CmbFilme, form.CmbSeller, form.CmdGrove}
+        For Each picker In {form.CmbPerson, form.CmbFilme, form.CmbSeller, form.CmbGrove}
             picker.SelectedIndex = 0
         Next
         Answer(Sub() form.TxtCount.Text = "1")
