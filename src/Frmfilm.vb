@@ -16,7 +16,7 @@ Public Class FrmFilm
     Private Sub BtnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDel.Click
         Dim cn As OleDb.OleDbConnection
         Dim cmd As OleDb.OleDbCommand
-        Dim sqh As String
+        Dim sql As String
         Dim msg As MsgBoxResult
         ' YesNo offers only these two answers, so anything but No goes on to delete.
         msg = MsgBox("ARE YOU SURE DELETE RECORD?", MsgBoxStyle.SystemModal + MsgBoxStyle.YesNo, "DELETE")
@@ -29,9 +29,9 @@ Public Class FrmFilm
         cn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=cdcloob.mdb"
         cn.Open()
         cmd = New OleDb.OleDbCommand
-        sqh = "DELETE  FROM  TBLfilme WHERE  fcode=?"
+        sql = "DELETE  FROM  TBLfilme WHERE  fcode=?"
         cmd.Connection = cn
-        cmd.CommandText = sqh
+        cmd.CommandText = sql
         cmd.Parameters.AddWithValue("fcode", TxtCodeD.Text)
         cmd.ExecuteNonQuery()
         cn.Close()
@@ -66,16 +66,16 @@ Public Class FrmFilm
     Private Sub BtnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOk.Click
         Dim cn As OleDb.OleDbConnection
         Dim cmd As OleDb.OleDbCommand
-        Dim sqh As String
+        Dim sql As String
         cn = New OleDb.OleDbConnection()
         Try
             cn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=cdcloob.mdb"
             cn.Open()
             cmd = New OleDb.OleDbCommand
-            sqh = "INSERT INTO Tblfilme(fcode,fname,fdir,factor,fcount)VALUES(?,?,?,?,?)"
+            sql = "INSERT INTO Tblfilme(fcode,fname,fdir,factor,fcount)VALUES(?,?,?,?,?)"
 
             cmd.Connection = cn
-            cmd.CommandText = sqh
+            cmd.CommandText = sql
             ' Positional binding applies here too: the five values must follow the column list
             ' order in the INSERT.
             cmd.Parameters.AddWithValue("fcode", TxtCode.Text)
@@ -106,15 +106,15 @@ Public Class FrmFilm
         Dim cn As OleDb.OleDbConnection
         Dim cmd As OleDb.OleDbCommand
         Dim dr As OleDb.OleDbDataReader
-        Dim sqh As String
+        Dim sql As String
         If e.KeyCode = System.Windows.Forms.Keys.Enter Then
             cn = New OleDb.OleDbConnection()
             cn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=cdcloob.mdb"
             cn.Open()
             cmd = New OleDb.OleDbCommand
-            sqh = "SELECT *FROM  TBLfilme WHERE fcode=?"
+            sql = "SELECT *FROM  TBLfilme WHERE fcode=?"
             cmd.Connection = cn
-            cmd.CommandText = sqh
+            cmd.CommandText = sql
             cmd.Parameters.AddWithValue("fcode", TxtCode.Text)
             dr = cmd.ExecuteReader
             ' No row means the code is free, so focus moves to the name box. On a match the
@@ -164,7 +164,7 @@ Public Class FrmFilm
     Private Sub BtnOkE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOkE.Click
         Dim cn As OleDb.OleDbConnection
         Dim cmd As OleDb.OleDbCommand
-        Dim sqh As String
+        Dim sql As String
         cn = New OleDb.OleDbConnection()
         Try
             cn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=cdcloob.mdb"
@@ -173,9 +173,9 @@ Public Class FrmFilm
             ' The new fcode is read from TxtCodeE and the WHERE key is the code of the film last
             ' loaded, so a changed code is stored on that row. With none loaded, the row changed
             ' is the one whose code equals the box text when this runs.
-            sqh = "update tblfilme set fcode=?,fname=?,fdir=?,factor=?,fcount=? WHERE fcode=?"
+            sql = "update tblfilme set fcode=?,fname=?,fdir=?,factor=?,fcount=? WHERE fcode=?"
             cmd.Connection = cn
-            cmd.CommandText = sqh
+            cmd.CommandText = sql
             ' OleDb binds ? placeholders by position and ignores the names given here. These six
             ' calls must stay in the same order as the SET list followed by the WHERE key.
             cmd.Parameters.AddWithValue("fcode", TxtCodeE.Text)
@@ -208,7 +208,7 @@ Public Class FrmFilm
         Dim cn As OleDb.OleDbConnection
         Dim cmd As OleDb.OleDbCommand
         Dim dr As OleDb.OleDbDataReader
-        Dim sqh As String
+        Dim sql As String
         cn = New OleDb.OleDbConnection()
         cn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=cdcloob.mdb"
         cn.Open()
@@ -216,9 +216,9 @@ Public Class FrmFilm
         ' Val reads the leading number of the reply, so "12ab" becomes 12. An empty or cancelled
         ' reply becomes 0, and the box then shows "0".
         TxtCodeE.Text = Val(InputBox("کد فیلم را وارد کنید ", "جستجو برای کد فیلم"))
-        sqh = "SELECT *FROM  TBLfilme WHERE fcode=?"
+        sql = "SELECT *FROM  TBLfilme WHERE fcode=?"
         cmd.Connection = cn
-        cmd.CommandText = sqh
+        cmd.CommandText = sql
         cmd.Parameters.AddWithValue("fcode", TxtCodeE.Text)
         dr = cmd.ExecuteReader
         If dr.HasRows = False Then
@@ -251,16 +251,16 @@ Public Class FrmFilm
         Dim cn As OleDb.OleDbConnection
         Dim cmd As OleDb.OleDbCommand
         Dim dr As OleDb.OleDbDataReader
-        Dim sqh As String
+        Dim sql As String
         cn = New OleDb.OleDbConnection()
         cn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=cdcloob.mdb"
         cn.Open()
         cmd = New OleDb.OleDbCommand
         ' Same Val parse as on the edit tab. Non-numeric input searches for code 0.
         TxtCodeD.Text = Val(InputBox("کد فیلم را وارد کنید ", "جستجو برای کد فیلم"))
-        sqh = "SELECT *FROM  TBLfilme WHERE fcode=?"
+        sql = "SELECT *FROM  TBLfilme WHERE fcode=?"
         cmd.Connection = cn
-        cmd.CommandText = sqh
+        cmd.CommandText = sql
         cmd.Parameters.AddWithValue("fcode", TxtCodeD.Text)
         dr = cmd.ExecuteReader
         If dr.HasRows = False Then
@@ -356,19 +356,19 @@ Public Class FrmFilm
         ' record into the edit boxes. A click on the header or on the blank new-row line loads
         ' nothing.
         If e.RowIndex < 0 OrElse DataGridView2.Rows(e.RowIndex).IsNewRow Then Exit Sub
-        Dim q As String = DataGridView2.Item(0, e.RowIndex).Value
+        Dim fcode As String = DataGridView2.Item(0, e.RowIndex).Value
         Dim cn As OleDb.OleDbConnection
         Dim cmd As OleDb.OleDbCommand
         Dim dr As OleDb.OleDbDataReader
-        Dim sqh As String
+        Dim sql As String
         cn = New OleDb.OleDbConnection()
         cn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=cdcloob.mdb"
         cn.Open()
         cmd = New OleDb.OleDbCommand
-        sqh = "SELECT *FROM  TBLfilme WHERE fcode=?"
+        sql = "SELECT *FROM  TBLfilme WHERE fcode=?"
         cmd.Connection = cn
-        cmd.CommandText = sqh
-        cmd.Parameters.AddWithValue("fcode", q)
+        cmd.CommandText = sql
+        cmd.Parameters.AddWithValue("fcode", fcode)
         dr = cmd.ExecuteReader
         If dr.HasRows = False Then
             MsgBox("رکورد مورد نظر یافت نشد ", MsgBoxStyle.SystemModal, "جستجو")
@@ -394,19 +394,19 @@ Public Class FrmFilm
         ' record into the delete boxes. A click on the header or on the blank new-row line loads
         ' nothing.
         If e.RowIndex < 0 OrElse DataGridView3.Rows(e.RowIndex).IsNewRow Then Exit Sub
-        Dim q As String = DataGridView3.Item(0, e.RowIndex).Value
+        Dim fcode As String = DataGridView3.Item(0, e.RowIndex).Value
         Dim cn As OleDb.OleDbConnection
         Dim cmd As OleDb.OleDbCommand
         Dim dr As OleDb.OleDbDataReader
-        Dim sqh As String
+        Dim sql As String
         cn = New OleDb.OleDbConnection()
         cn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=cdcloob.mdb"
         cn.Open()
         cmd = New OleDb.OleDbCommand
-        sqh = "SELECT *FROM  TBLfilme WHERE fcode=?"
+        sql = "SELECT *FROM  TBLfilme WHERE fcode=?"
         cmd.Connection = cn
-        cmd.CommandText = sqh
-        cmd.Parameters.AddWithValue("fcode", q)
+        cmd.CommandText = sql
+        cmd.Parameters.AddWithValue("fcode", fcode)
         dr = cmd.ExecuteReader
         If dr.HasRows = False Then
             MsgBox("رکورد مورد نظر یافت نشد ", MsgBoxStyle.SystemModal, "جستجو")

@@ -113,7 +113,7 @@ Public Class FrmSeller
         End If
     End Sub
 
-    Private Sub TextBox14_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtNamed.KeyDown
+    Private Sub TxtNamed_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtNamed.KeyDown
         If e.KeyCode = Keys.Enter Then
             TxtFamd.Select()
         End If
@@ -189,10 +189,10 @@ Public Class FrmSeller
     End Sub
 
     Private Sub BtnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDel.Click
-        Dim x As MsgBoxResult
-        x = MsgBox("ARE YOU SURE DELETE RECORD?", MsgBoxStyle.SystemModal + MsgBoxStyle.YesNo, "DELETE")
+        Dim answer As MsgBoxResult
+        answer = MsgBox("ARE YOU SURE DELETE RECORD?", MsgBoxStyle.SystemModal + MsgBoxStyle.YesNo, "DELETE")
         ' Only an explicit No cancels. Yes is the only other choice a YesNo box offers.
-        If x = vbNo Then
+        If answer = vbNo Then
             Exit Sub
         End If
         Dim cnn As New OleDbConnection

@@ -307,7 +307,7 @@ Public Class FrmGrov
         ' columns are reordered, this index must change too. A click on the header or on the
         ' blank new-row line loads nothing.
         If e.RowIndex < 0 OrElse DataGridView2.Rows(e.RowIndex).IsNewRow Then Exit Sub
-        Dim x As String = DataGridView2.Item(0, e.RowIndex).Value
+        Dim gcode As String = DataGridView2.Item(0, e.RowIndex).Value
 
         Dim Connection As New OleDbConnection
         Dim s, s1 As String
@@ -320,7 +320,7 @@ Public Class FrmGrov
         s = "SELECT *FROM  TBLgrov WHERE gcode=?"
         cm.Connection = Connection
         cm.CommandText = s
-        cm.Parameters.AddWithValue("@gcode", x)
+        cm.Parameters.AddWithValue("@gcode", gcode)
         d = cm.ExecuteReader
         If d.HasRows = False Then
             MsgBox("رکورد مورد نظر یافت نشد ", MsgBoxStyle.SystemModal, "جستجو")
@@ -337,7 +337,7 @@ Public Class FrmGrov
 
     Private Sub DataGridView3_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellContentClick
         If e.RowIndex < 0 OrElse DataGridView3.Rows(e.RowIndex).IsNewRow Then Exit Sub
-        Dim x As String = DataGridView3.Item(0, e.RowIndex).Value
+        Dim gcode As String = DataGridView3.Item(0, e.RowIndex).Value
 
         Dim Connection As New OleDbConnection
         Dim s, s1 As String
@@ -350,7 +350,7 @@ Public Class FrmGrov
         s = "SELECT *FROM  TBLgrov WHERE gcode=?"
         cm.Connection = Connection
         cm.CommandText = s
-        cm.Parameters.AddWithValue("@gcode", x)
+        cm.Parameters.AddWithValue("@gcode", gcode)
         d = cm.ExecuteReader
         If d.HasRows = False Then
             MsgBox("رکورد مورد نظر یافت نشد ", MsgBoxStyle.SystemModal, "جستجو")
